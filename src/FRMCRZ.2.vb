@@ -328,7 +328,7 @@ Partial Public Class FRMCRZ
     End Sub
 #End Region
 
-    Private Sub CMDIMPDHID_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CMDIMPDHID_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CMDIMPDHID.Click
         ' This local variable hides the field of the same name. As a result, the form title and
         ' the field still point at DADOS.CRZ after an import.
         Dim ARQCRZ As String
@@ -484,7 +484,64 @@ Partial Public Class FRMCRZ
         End If
     End Sub
 
-    Private Sub BTSALVAR_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CRZ_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        TAB.SelectedTab = TAB1
+        Show()
+        Call SUBABRIRDADOS()
+    End Sub
+
+    Private Sub BTSALVAR_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BTSALVAR.Click
         CMDSALVAR()
     End Sub
+
+    ''' <summary>
+    ''' Writes VSXPROJ\DADOS.CRZ from the form, in the order and columns that SUBABRIRDADOS reads.
+    ''' </summary>
+    Private Sub CMDSALVAR()
+        ARQCRZ = VSXPROJ & "\DADOS.CRZ"
+        FileOpen(1, ARQCRZ, OpenMode.Output)
+        LINHA1 = ""
+        For Each TB As TextBox In New TextBox() {TXTB1, TXTB2, TXTB3, TXTB4, TXTB5, TXTB6, TXTB7, TXTB8}
+            LINHA1 = LINHA1 & Mid(TB.Text & " ", 1, 1)
+        Next
+        PrintLine(1, LINHA1 & " " & Mid(TXTB10.Text & " ", 1, 1) & TXTDESCR.Text)
+        PrintLine(1, CAMPO(TXTLPP.Text) & CAMPO(TXTBOCA.Text) & CAMPO(TXTPONTAL.Text) & CAMPO(TXTCALADO.Text) & CAMPO(TXTDENS.Text))
+        PrintLine(1, CAMPO(TXTDESLI.Text) & CAMPO(TXTDESLF.Text) & CAMPO(TXTPASSOT.Text) & CAMPO(TXTPASSOD.Text))
+        XNB = CStr(Val(TXTNB.Text))
+        XNL = CStr(Val(TXTNL.Text))
+        XNLC = CStr(Val(TXTNLC.Text))
+        XNA = CStr(Val(TXTNA.Text))
+        PrintLine(1, CAMPO(XNB) & CAMPO(XNL) & CAMPO(XNLC) & CAMPO(XNA))
+        ' The X, Z, ZC and angle lists, and after the sections the SUPC list: one grid row each.
+        PrintLine(1, CRZ_LISTA(DGVX, XNB))
+        PrintLine(1, CRZ_LISTA(DGVZ, XNL))
+        PrintLine(1, CRZ_LISTA(DGVZC, XNLC))
+        PrintLine(1, CRZ_LISTA(DGVANG, XNA))
+        ' Two lines per section: NPLD, IGB and the Z values from the Z row, the Y values from the Y row.
+        For M As Integer = 1 To CInt(XNB)
+            NPLD = Trim(DGVBAL.Rows(2 * M - 2).Cells(3).Value)
+            LINHA1 = CAMPO(NPLD) & CAMPO(DGVBAL.Rows(2 * M - 2).Cells(2).Value)
+            LINHA2 = ""
+            For J As Integer = 1 To CInt(NPLD)
+                LINHA1 = LINHA1 & CAMPO(DGVBAL.Rows(2 * M - 2).Cells(J + 4).Value)
+                LINHA2 = LINHA2 & CAMPO(DGVBAL.Rows(2 * M - 1).Cells(J + 4).Value)
+            Next
+            PrintLine(1, LINHA1)
+            PrintLine(1, LINHA2)
+        Next
+        PrintLine(1, CRZ_LISTA(DGVSUPC, XNB))
+        PrintLine(1, CAMPO(TXTYCOOR1.Text) & CAMPO(TXTZCOOR1.Text))
+        PrintLine(1, CAMPO(TXTYCOOR2.Text) & CAMPO(TXTZCOOR2.Text))
+        FileClose(1)
+        MsgBox("ARQUIVO SALVO COM SUCESSO!")
+    End Sub
+
+    ' The first N cells of the grid's only row, as one line.
+    Private Function CRZ_LISTA(ByVal DGV As DataGridView, ByVal N As String) As String
+        LINHA = ""
+        For I As Integer = 1 To CInt(N)
+            LINHA = LINHA & CAMPO(DGV.Rows(0).Cells(I - 1).Value)
+        Next
+        Return LINHA
+    End Function
 End Class

@@ -414,4 +414,113 @@ Partial Public Class FRMEST
 
     End Sub
 
+    ''' <summary>
+    ''' Shows loading condition N: its two titles, one DGVEST row per item line (ITEM in columns 1-30,
+    ''' PESO, LCG, VCG and SUPLIV in 10-column fields), and the passengers line after the "9" line.
+    ''' </summary>
+    Private Sub EST_CONDEST(ByVal N As Integer)
+        LB1.Text = N & "/" & NCOND
+        TBTITULO1.Text = LINHACOND(N, 1)
+        TBTITULO2.Text = LINHACOND(N, 2)
+        DGVEST.Rows.Clear()
+        For L = 3 To NLCOND(N) - 2
+            LINHA = LINHACOND(N, L)
+            DGVEST.Rows.Add(Trim(Mid(LINHA, 1, 30)), Trim(Mid(LINHA, 31, 10)), Trim(Mid(LINHA, 41, 10)), Trim(Mid(LINHA, 51, 10)), Trim(Mid(LINHA, 61, 10)))
+        Next
+        LINHA = LINHACOND(N, NLCOND(N))
+        PPASS = Trim(Mid(LINHA, 1, 8))
+        BPASS = Trim(Mid(LINHA, 9, 8))
+        TXTPPASS.Text = PPASS
+        TXTBPASS.Text = BPASS
+    End Sub
+
+    ''' <summary>
+    ''' Keeps what the form shows of condition NCONDX in LINHACOND and NLCOND, in the layout that
+    ''' EST_CONDEST reads; its "9" line stays as it was.
+    ''' </summary>
+    Private Sub EST_GUARDACOND() Handles DGVEST.Leave, TBTITULO1.Leave, TBTITULO2.Leave, TXTPPASS.Leave, TXTBPASS.Leave
+        DGVEST.EndEdit()
+        LINHA = LINHACOND(NCONDX, NLCOND(NCONDX) - 1)
+        LINHACOND(NCONDX, 1) = TBTITULO1.Text
+        LINHACOND(NCONDX, 2) = TBTITULO2.Text
+        LL = 2
+        For Each ROW As DataGridViewRow In DGVEST.Rows
+            If Not ROW.IsNewRow Then
+                LL = LL + 1
+                LINHACOND(NCONDX, LL) = LSet(Trim(CStr(ROW.Cells(0).Value)), 30) & COLUNA(ROW.Cells(1).Value, 10) & _
+                    COLUNA(ROW.Cells(2).Value, 10) & COLUNA(ROW.Cells(3).Value, 10) & COLUNA(ROW.Cells(4).Value, 10)
+            End If
+        Next
+        PPASS = Trim(TXTPPASS.Text)
+        BPASS = Trim(TXTBPASS.Text)
+        LINHACOND(NCONDX, LL + 1) = LINHA
+        LINHACOND(NCONDX, LL + 2) = LSet(PPASS, 8) & LSet(BPASS, 8)
+        NLCOND(NCONDX) = LL + 2
+    End Sub
+
+    Private Sub BT1_Click(sender As System.Object, e As System.EventArgs) Handles BT1.Click
+        If NCONDX > 1 Then
+            NCONDX = NCONDX - 1
+            EST_CONDEST(NCONDX)
+        End If
+    End Sub
+
+    Private Sub BT2_Click(sender As System.Object, e As System.EventArgs) Handles BT2.Click
+        If NCONDX < NCOND Then
+            NCONDX = NCONDX + 1
+            EST_CONDEST(NCONDX)
+        End If
+    End Sub
+
+    ' INCLUIR: a new empty condition after the last.
+    Private Sub BTINC_Click(sender As System.Object, e As System.EventArgs) Handles BTINC.Click
+        NCOND = NCOND + 1
+        NLCOND(NCOND) = 4
+        LINHACOND(NCOND, 1) = ""
+        LINHACOND(NCOND, 2) = ""
+        LINHACOND(NCOND, 3) = "9"
+        LINHACOND(NCOND, 4) = "0.000   0.000"
+        NCONDX = NCOND
+        EST_CONDEST(NCONDX)
+    End Sub
+
+    ' EXCLUIR: the shown condition; the ones after it move up one.
+    Private Sub BTEXC_Click(sender As System.Object, e As System.EventArgs) Handles BTEXC.Click
+        If NCOND > 1 Then
+            For EE = NCONDX To NCOND - 1
+                NLCOND(EE) = NLCOND(EE + 1)
+                For LL = 1 To NLCOND(EE)
+                    LINHACOND(EE, LL) = LINHACOND(EE + 1, LL)
+                Next
+            Next
+            NCOND = NCOND - 1
+            If NCONDX > NCOND Then NCONDX = NCOND
+            EST_CONDEST(NCONDX)
+        End If
+    End Sub
+
+    Private Sub BTCOP_Click(sender As System.Object, e As System.EventArgs) Handles BTCOP.Click
+        EST_COPIACOND(1)
+    End Sub
+
+    Private Sub BTCOPP_Click(sender As System.Object, e As System.EventArgs) Handles BTCOPP.Click
+        EST_COPIACOND(2)
+    End Sub
+
+    ' Copies into the shown condition the items, "9" line and passengers line of the condition N
+    ' before it; the titles stay.
+    Private Sub EST_COPIACOND(ByVal N As Integer)
+        If NCONDX - N >= 1 Then
+            NLCOND(NCONDX) = NLCOND(NCONDX - N)
+            For LL = 3 To NLCOND(NCONDX)
+                LINHACOND(NCONDX, LL) = LINHACOND(NCONDX - N, LL)
+            Next
+            EST_CONDEST(NCONDX)
+        End If
+    End Sub
+
+    Private Sub BTSAIR_Click(sender As System.Object, e As System.EventArgs) Handles BTSAIR.Click
+        Me.Close()
+    End Sub
+
 End Class

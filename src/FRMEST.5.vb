@@ -51,7 +51,7 @@ Partial Public Class FRMEST
             NPHID = CInt(Val(Mid(LINHA, 1, 2)))
             NPLDA = NPHID
             DGVHID.Rows.Clear()
-            DGVEXP.Rows.Clear()
+            DGVLDA.Rows.Clear()
             For I = 1 To NPHID
                 LINHA = LineInput(2)
                 ' Columns 1-48 hold six hydrostatic values. PLDA reuses column 1 and takes columns
@@ -68,7 +68,7 @@ Partial Public Class FRMEST
 
                 DGVHID.Rows.Add(HID(1, I), HID(2, I), HID(3, I), HID(4, I), HID(5, I), HID(6, I))
 
-                DGVLDA.Rows.Add(PEXP(1, I), PEXP(2, I), PEXP(3, I))
+                DGVLDA.Rows.Add(PLDA(1, I), PLDA(2, I), PLDA(3, I))
 
             Next
             FileClose(2)
@@ -114,15 +114,15 @@ Partial Public Class FRMEST
                 Next
             Next
             LINHA = LineInput(3)
-            ' With NAKN = 6, TETADE goes to cell 7 and TETAF to cell 8.
+            ' TETADE goes to cell 13 and TETAF to cell 14, after the 12 angle columns.
             For K = 1 To NDKN
                 TETADE(K) = Trim(Mid(LINHA, (K * 8) - 7, 8))
-                DGVCRZ.Rows(K - 1).Cells(NAKN + 1).Value = TETADE(K)
+                DGVCRZ.Rows(K - 1).Cells(13).Value = TETADE(K)
             Next
             LINHA = LineInput(3)
             For I = 1 To NDKN
                 TETAF(I) = Trim(Mid(LINHA, (I * 8) - 7, 8))
-                DGVCRZ.Rows(I - 1).Cells(NAKN + 2).Value = TETAF(I)
+                DGVCRZ.Rows(I - 1).Cells(14).Value = TETAF(I)
             Next
             FileClose(3)
         Else
@@ -132,5 +132,99 @@ Partial Public Class FRMEST
 
     Private Sub BTSALVAR_Click(sender As System.Object, e As System.EventArgs) Handles BTSALVAR.Click
         CMDSALVAR()
+    End Sub
+
+    ''' <summary>
+    ''' Writes DADOS.EST and DADOS.SUP from the form, in the order and columns that
+    ''' SUBABRIRDADOSEST and SUBABRIRDADOSSUP read.
+    ''' </summary>
+    Private Sub CMDSALVAR()
+        ARQEST = VSXPROJ & "\DADOS.EST"
+        FileOpen(1, ARQEST, OpenMode.Output)
+        LINHA1 = ""
+        For Each TB As TextBox In New TextBox() {TXTB1, TXTB2, TXTB3, TXTB4, TXTB5, TXTB6}
+            LINHA1 = LINHA1 & CStr(Val(TB.Text))
+        Next
+        PrintLine(1, LINHA1 & Format(Val(TXTB7.Text), "00") & "  " & TXTCCC.Text)
+        PrintLine(1, COLUNA(TXTLPP.Text, 8) & COLUNA(TXTBOCA.Text, 8) & COLUNA(TXTPONTAL.Text, 8) & COLUNA(TXTCALADO.Text, 8) & _
+                     COLUNA(TXTPALAGX.Text, 8) & COLUNA(TXTPALAGY.Text, 8) & COLUNA(TXTPALAGZ.Text, 8))
+        ' Hydrostatic table: a count line, then one line per draft.
+        NPHID = DGVHID.Rows.Count - IIf(DGVHID.AllowUserToAddRows, 1, 0)
+        PrintLine(1, COLUNA(NPHID, 2))
+        For K = 1 To NPHID
+            LINHA = ""
+            For J = 0 To 5
+                LINHA = LINHA & COLUNA(DGVHID.Rows(K - 1).Cells(J).Value, 8)
+            Next
+            PrintLine(1, LINHA)
+        Next
+        ' Cross curves: counts, the NAKN angles, the displacements, a KN line per displacement,
+        ' then Teta De and Teta F (grid columns 13 and 14).
+        NDKN = DGVCRZ.Rows.Count - IIf(DGVCRZ.AllowUserToAddRows, 1, 0)
+        PrintLine(1, COLUNA(NAKN, 2) & " " & COLUNA(NDKN, 2))
+        LINHA = ""
+        For K = 1 To NAKN
+            LINHA = LINHA & COLUNA(ANGKN(K), 8)
+        Next
+        PrintLine(1, LINHA)
+        LINHA = ""
+        For K = 1 To NDKN
+            LINHA = LINHA & COLUNA(DGVCRZ.Rows(K - 1).Cells(0).Value, 8)
+        Next
+        PrintLine(1, LINHA)
+        For K = 1 To NDKN
+            LINHA = ""
+            For J = 1 To NAKN
+                LINHA = LINHA & COLUNA(DGVCRZ.Rows(K - 1).Cells(J).Value, 8)
+            Next
+            PrintLine(1, LINHA)
+        Next
+        For Each J In New Integer() {13, 14}
+            LINHA = ""
+            For K = 1 To NDKN
+                LINHA = LINHA & COLUNA(DGVCRZ.Rows(K - 1).Cells(J).Value, 8)
+            Next
+            PrintLine(1, LINHA)
+        Next
+        PrintLine(1, LINHAX(1))
+        PrintLine(1, LINHAX(2))
+        PrintLine(1, COLUNA(TXTPESO.Text, 8) & COLUNA(TXTLCG.Text, 8) & COLUNA(TXTVCG.Text, 8) & COLUNA(TXTDESL.Text, 8))
+        PrintLine(1, Mid(CBCRIT.Text, 1, 3) & XCRITA)
+        PrintLine(1, COLUNA(TXTVSER.Text, 8) & COLUNA(TXTBPULL.Text, 8) & COLUNA(TXTBGATO.Text, 8))
+        ' DGVLDA and DGVEXP: a count line, then three lines, line K holding column K of every row.
+        For Each DGV As DataGridView In New DataGridView() {DGVLDA, DGVEXP}
+            NLIN = DGV.Rows.Count - IIf(DGV.AllowUserToAddRows, 1, 0)
+            PrintLine(1, COLUNA(NLIN, 2))
+            For K = 0 To 2
+                LINHA = ""
+                For J = 1 To NLIN
+                    LINHA = LINHA & COLUNA(DGV.Rows(J - 1).Cells(K).Value, 8)
+                Next
+                PrintLine(1, LINHA)
+            Next
+        Next
+        ' The loading conditions, the shown one as the form holds it.
+        EST_GUARDACOND()
+        For EE = 1 To NCOND
+            For LL = 1 To NLCOND(EE)
+                PrintLine(1, LINHACOND(EE, LL))
+            Next
+        Next
+        FileClose(1)
+
+        ' DADOS.SUP: the count, then per row a 20-column name and ten 10-column fields.
+        ARQSUP = VSXPROJ & "\DADOS.SUP"
+        FileOpen(5, ARQSUP, OpenMode.Output)
+        NSUP = DGVSUP.Rows.Count - IIf(DGVSUP.AllowUserToAddRows, 1, 0)
+        PrintLine(5, CStr(NSUP))
+        For K = 0 To NSUP - 1
+            LINHA = LSet(Trim(CStr(DGVSUP.Rows(K).Cells(0).Value)), 20)
+            For J = 1 To 10
+                LINHA = LINHA & COLUNA(DGVSUP.Rows(K).Cells(J).Value, 10)
+            Next
+            PrintLine(5, LINHA)
+        Next
+        FileClose(5)
+        MsgBox("ARQUIVO SALVO COM SUCESSO!")
     End Sub
 End Class

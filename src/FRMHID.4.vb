@@ -477,7 +477,7 @@ Partial Public Class FRMHID
     ''' Replaces the section, contour and section-value grids with data from VSXPROJ\DBAL.HID. Text
     ''' boxes are left as they are.
     ''' </summary>
-    Private Sub CMDIMPDBAL_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CMDIMPDBAL_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CMDIMPDBAL.Click
         Dim ARQBAL As String
         Dim K1 As Integer
         Dim K2 As Integer
@@ -646,9 +646,105 @@ Partial Public Class FRMHID
         End If
     End Sub
 
-    Private Sub BTSALVAR_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub BTSALVAR_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BTSALVAR.Click
 
         CMDSALVAR()
+
+    End Sub
+
+    Private Sub BTVDA_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BTVDA.Click
+        ABRIRARQ(Application.StartupPath & "\VDAHID.WMV")
+    End Sub
+
+    ''' <summary>
+    ''' Writes VSXPROJ\DADOS.HID from the form, in the order and columns that SUBABRIRDADOS reads.
+    ''' </summary>
+    Private Sub CMDSALVAR()
+
+        Dim RUNS As New List(Of String)
+
+        ARQHID = VSXPROJ & "\DADOS.HID"
+        FileOpen(1, ARQHID, OpenMode.Output)
+
+        LINHA1 = ""
+        For Each TB As TextBox In New TextBox() {TXTB1, TXTB2, TXTB3, TXTB4, TXTB5, TXTB6, TXTB7, TXTB8, TXTB9, TXTB10}
+            LINHA1 = LINHA1 & Mid(TB.Text & " ", 1, 1)
+        Next
+        PrintLine(1, LINHA1 & TXTDESCR.Text)
+        PrintLine(1, CAMPO(TXTLPP.Text) & CAMPO(TXTBOCA.Text) & CAMPO(TXTPONTAL.Text) & CAMPO(TXTCALADO.Text))
+        PrintLine(1, CAMPO(TXTLOA.Text) & CAMPO(TXTDENS.Text) & CAMPO(TXTESPQ.Text) & CAMPO(TXTESPCH.Text) & _
+                     CAMPO(TXTDISTPR.Text) & CAMPO(TXTDISTSM.Text) & CAMPO(TXTPASSO.Text))
+
+        '*****************************************************************************************
+        ' Sections: a Z row and a Y row each in DGVBAL. The thickness column gives the runs: a line
+        ' per run of equal thickness, with the last section of that run.
+        XNB = "0"
+        For Each ROW As DataGridViewRow In DGVBAL.Rows
+            If CStr(ROW.Cells(5).Value) = "Z" Then XNB = CStr(CInt(XNB) + 1)
+        Next
+        For K As Integer = 1 To CInt(XNB)
+            XESPB(K) = Trim(DGVBAL.Rows(2 * K - 2).Cells(2).Value)
+            If K > 1 AndAlso XESPB(K) <> XESPB(K - 1) Then RUNS.Add(CAMPO(XESPB(K - 1)) & CAMPO(K - 1))
+            If K = CInt(XNB) Then RUNS.Add(CAMPO(XESPB(K)) & CAMPO(K))
+        Next
+        PrintLine(1, CAMPO(XNB) & CAMPO(RUNS.Count) & CAMPO(TXTDISTOR.Text))
+        For Each LINHA In RUNS
+            PrintLine(1, LINHA)
+        Next
+
+        '*****************************************************************************************
+        XNEL = CStr(DGVESPL.Rows.Count - IIf(DGVESPL.AllowUserToAddRows, 1, 0))
+        PrintLine(1, CAMPO(XNL) & CAMPO(XNEL) & CAMPO(TXTDISTLB.Text))
+        For K As Integer = 1 To CInt(XNEL)
+            PrintLine(1, CAMPO(DGVESPL.Rows(K - 1).Cells(0).Value) & CAMPO(DGVESPL.Rows(K - 1).Cells(1).Value))
+        Next
+
+        '*****************************************************************************************
+        ' Three lines per section: id and NB in columns 1-2 and 4-8, NPLD IGB and the Z values, the
+        ' Y values.
+        For K As Integer = 1 To CInt(XNB)
+            With DGVBAL.Rows(2 * K - 2)
+                PrintLine(1, LSet(Trim(.Cells(0).Value), 2) & " " & Trim(.Cells(1).Value).PadLeft(5))
+                NPLD = Trim(.Cells(4).Value)
+                LINHA2 = CAMPO(NPLD) & CAMPO(.Cells(3).Value)
+                LINHA3 = ""
+                For XK As Integer = 1 To CInt(NPLD)
+                    LINHA2 = LINHA2 & CAMPO(.Cells(XK + 5).Value)
+                    LINHA3 = LINHA3 & CAMPO(DGVBAL.Rows(2 * K - 1).Cells(XK + 5).Value)
+                Next
+            End With
+            PrintLine(1, LINHA2)
+            PrintLine(1, LINHA3)
+        Next
+
+        '*****************************************************************************************
+        ' The two contour blocks: a leading line that the reader skips, then the Z line (the point
+        ' count and IGC first), the X line and the Y line.
+        For Each DGV As DataGridView In New DataGridView() {DGVCONR, DGVCONV}
+            LINHA1 = CAMPO(DGV.Rows(0).Cells(0).Value) & CAMPO(DGV.Rows(0).Cells(1).Value)
+            LINHA2 = ""
+            LINHA3 = ""
+            For K As Integer = 1 To CInt(Trim(DGV.Rows(0).Cells(0).Value))
+                LINHA1 = LINHA1 & CAMPO(DGV.Rows(0).Cells(K + 2).Value)
+                LINHA2 = LINHA2 & CAMPO(DGV.Rows(1).Cells(K + 2).Value)
+                LINHA3 = LINHA3 & CAMPO(DGV.Rows(2).Cells(K + 2).Value)
+            Next
+            PrintLine(1)
+            PrintLine(1, LINHA1)
+            PrintLine(1, LINHA2)
+            PrintLine(1, LINHA3)
+        Next
+
+        '*****************************************************************************************
+        PrintLine(1)
+        LINHA = ""
+        For K As Integer = 1 To CInt(XNB)
+            LINHA = LINHA & CAMPO(DGVCONS.Rows(0).Cells(K - 1).Value)
+        Next
+        PrintLine(1, LINHA)
+
+        FileClose(1)
+        MsgBox("ARQUIVO SALVO COM SUCESSO!")
 
     End Sub
 

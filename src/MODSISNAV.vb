@@ -1,0 +1,43 @@
+Module MODSISNAV
+
+    'PASTA DO PROJETO DA EMBARCAÇÃO (DADOS.HID, DADOS.CRZ, DADOS.EST ...)
+    Public VSXPROJ As String
+    'EDIÇÃO DO SISTEMA
+    Public Const SISNOME As String = "SISNAV2000"
+
+    'SISNAV2000 [HID|CRZ|EST] [PASTA DO PROJETO]
+    Public Sub Main(ByVal ARGS() As String)
+        FRMSENHA.ShowDialog()
+        VSXPROJ = CurDir()
+        If ARGS.Length > 1 Then VSXPROJ = ARGS(1)
+        If ARGS.Length > 0 Then
+            Select Case UCase(ARGS(0))
+                Case "HID" : Application.Run(New FRMHID)
+                Case "CRZ" : Application.Run(New FRMCRZ)
+                Case "EST" : Application.Run(New FRMEST)
+            End Select
+        End If
+    End Sub
+
+    'ABRE O ARQUIVO COM O PROGRAMA DA ÁREA DE TRABALHO (OU COM PROG), PELO INTERPRETADOR DE COMANDOS
+    Public Sub ABRIRARQ(ByVal ARQ As String, Optional ByVal PROG As String = "")
+        If IO.File.Exists(ARQ) Then
+            Process.Start(Environ("COMSPEC"), "/C START """" " & PROG & " """ & ARQ & """")
+        Else
+            MsgBox("ARQUIVO NÃO ENCONTRADO!")
+        End If
+    End Sub
+
+    'UM VALOR DAS LINHAS LIDAS POR SPLIT: UM ESPAÇO E 7 COLUNAS; VAZIO ESCREVE 0.000
+    Public Function CAMPO(ByVal VALOR As Object) As String
+        Dim TEXTO As String = Trim(CStr(VALOR))
+        If TEXTO = "" Then TEXTO = "0.000"
+        Return " " & TEXTO.PadLeft(7)
+    End Function
+
+    'UM VALOR EM COLUNAS FIXAS: N COLUNAS, ALINHADO À DIREITA
+    Public Function COLUNA(ByVal VALOR As Object, ByVal N As Integer) As String
+        Return RSet(Trim(CStr(VALOR)), N)
+    End Function
+
+End Module
