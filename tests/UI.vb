@@ -58,3 +58,22 @@ Module COMSPECREGISTRO
         IO.File.AppendAllText(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "COMSPEC.LOG"), String.Join(" ", ARGS) & vbLf)
     End Sub
 End Module
+
+' What a form shows: every text box and every grid cell, trimmed, by name.
+Module TELAS
+    Public Function TELA(ByVal C As Control) As List(Of String)
+        Dim L As New List(Of String)
+        For Each FILHO As Control In C.Controls
+            If TypeOf FILHO Is TextBox Then L.Add(FILHO.Name & "=" & Trim(FILHO.Text))
+            If TypeOf FILHO Is DataGridView Then
+                For Each ROW As DataGridViewRow In CType(FILHO, DataGridView).Rows
+                    For Each CELL As DataGridViewCell In ROW.Cells
+                        L.Add(FILHO.Name & "(" & ROW.Index & "," & CELL.ColumnIndex & ")=" & Trim(CStr(CELL.Value)))
+                    Next
+                Next
+            End If
+            L.AddRange(TELA(FILHO))
+        Next
+        Return L
+    End Function
+End Module
