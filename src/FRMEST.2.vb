@@ -55,4 +55,42 @@ Partial Public Class FRMEST
     End Sub
 
     'Exigido pelo Windows Form Designer
+
+    ''' <summary>
+    ''' CALCULAR CONDIÇÕES: saves, writes EST.DAT (the data file and the report) and EST.BAT (the
+    ''' calculation program on EST.DAT), runs EST.BAT through the command interpreter to its end, then
+    ''' opens the report SEST.TXT with the text viewer.
+    ''' </summary>
+    Private Sub BTCALCULAR_Click(sender As System.Object, e As System.EventArgs) Handles BTCALCULAR.Click
+        CMDSALVAR()
+        ARQEXE1 = Application.StartupPath & "\EST.EXE"
+        ARQEXE2 = "NOTEPAD.EXE"
+        DATEST = ARQEST
+        FileOpen(4, ESTDAT, OpenMode.Output)
+        PrintLine(4, DATEST)
+        PrintLine(4, SESTTXT)
+        FileClose(4)
+        FileOpen(4, ESTBAT, OpenMode.Output)
+        PrintLine(4, """" & ARQEXE1 & """ """ & ESTDAT & """")
+        FileClose(4)
+        Start(Environ("COMSPEC"), "/C """ & ESTBAT & """").WaitForExit()
+        ABRIRARQ(SESTTXT, ARQEXE2)
+    End Sub
+
+    ' RELATORIO DOC: the report SEST.TXT saved by Word as SEST.DOC beside it, and shown.
+    Private Sub BTRELATORIODOC_Click(sender As System.Object, e As System.EventArgs) Handles BTRELATORIODOC.Click
+        If IO.File.Exists(SESTTXT) Then
+            Dim WORD As Object = CreateObject("Word.Application")
+            Dim DOC As Object = WORD.Documents.Open(SESTTXT)
+            DOC.SaveAs(VSXPROJ & "\SEST.DOC", 0)
+            WORD.Visible = True
+        Else
+            MsgBox("ARQUIVO NÃO ENCONTRADO!")
+        End If
+    End Sub
+
+    Private Sub BTVDA_Click(sender As System.Object, e As System.EventArgs) Handles BTVDA.Click
+        ABRIRARQ(Application.StartupPath & "\VDAEST.WMV")
+    End Sub
+
 End Class

@@ -227,4 +227,83 @@ Partial Public Class FRMEST
         FileClose(5)
         MsgBox("ARQUIVO SALVO COM SUCESSO!")
     End Sub
+
+    ''' <summary>
+    ''' Reads DHID.XLS through Excel: row 1 holds the titles, then one row per draft until column A is
+    ''' empty, columns A-F as DGVHID and G-H the waterline length and beam for DGVLDA.
+    ''' </summary>
+    Private Sub CMDIMPDHIDXLS_Click(sender As System.Object, e As System.EventArgs) Handles CMDIMPDHIDXLS.Click
+        Dim ANTERIOR As String = VSXPROJ & "\DHID.XLS"
+        TAB.SelectedTab = TAB3
+        If System.IO.File.Exists(ANTERIOR) = True Then
+            Dim EXCEL As Object = CreateObject("Excel.Application")
+            Dim PLANILHA As Object = EXCEL.Workbooks.Open(ANTERIOR).Worksheets(1)
+            DGVHID.Rows.Clear()
+            DGVLDA.Rows.Clear()
+            NPHID = 0
+            Do While CELULA(PLANILHA, NPHID + 2, 1) <> ""
+                NPHID = NPHID + 1
+                For J = 1 To 6
+                    HID(J, NPHID) = CELULA(PLANILHA, NPHID + 1, J)
+                Next
+                PLDA(1, NPHID) = HID(1, NPHID)
+                PLDA(2, NPHID) = CELULA(PLANILHA, NPHID + 1, 7)
+                PLDA(3, NPHID) = CELULA(PLANILHA, NPHID + 1, 8)
+                DGVHID.Rows.Add(HID(1, NPHID), HID(2, NPHID), HID(3, NPHID), HID(4, NPHID), HID(5, NPHID), HID(6, NPHID))
+                DGVLDA.Rows.Add(PLDA(1, NPHID), PLDA(2, NPHID), PLDA(3, NPHID))
+            Loop
+            NPLDA = NPHID
+            EXCEL.Quit()
+            MsgBox("ARQUIVO IMPORTADO COM SUCESSO!")
+        Else
+            MsgBox("ARQUIVO NÃO ENCONTRADO!")
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Reads DCRZ.XLS through Excel: row 1 holds the heel angles in B-M (blank where unused), then one
+    ''' row per displacement until column A is empty: the displacement, its KN values in B-M, Teta De
+    ''' in N and Teta F in O.
+    ''' </summary>
+    Private Sub CMDIMPDCRZXLS_Click(sender As System.Object, e As System.EventArgs) Handles CMDIMPDCRZXLS.Click
+        Dim ANTERIOR As String = VSXPROJ & "\DCRZ.XLS"
+        TAB.SelectedTab = TAB4
+        If System.IO.File.Exists(ANTERIOR) = True Then
+            Dim EXCEL As Object = CreateObject("Excel.Application")
+            Dim PLANILHA As Object = EXCEL.Workbooks.Open(ANTERIOR).Worksheets(1)
+            NAKN = 0
+            Do While NAKN < 12 AndAlso CELULA(PLANILHA, 1, NAKN + 2) <> ""
+                NAKN = NAKN + 1
+                ANGKN(NAKN) = CELULA(PLANILHA, 1, NAKN + 1)
+            Loop
+            For K = 1 To 12
+                DGVCRZ.Columns(K).HeaderCell.Value = IIf(K <= NAKN, ANGKN(K), "")
+            Next
+            DGVCRZ.Rows.Clear()
+            NDKN = 0
+            Do While CELULA(PLANILHA, NDKN + 2, 1) <> ""
+                NDKN = NDKN + 1
+                DESLKN(NDKN) = CELULA(PLANILHA, NDKN + 1, 1)
+                TETADE(NDKN) = CELULA(PLANILHA, NDKN + 1, 14)
+                TETAF(NDKN) = CELULA(PLANILHA, NDKN + 1, 15)
+                DGVCRZ.Rows.Add()
+                DGVCRZ.Rows(NDKN - 1).Cells(0).Value = DESLKN(NDKN)
+                For I = 1 To NAKN
+                    KN(NDKN, I) = CELULA(PLANILHA, NDKN + 1, I + 1)
+                    DGVCRZ.Rows(NDKN - 1).Cells(I).Value = KN(NDKN, I)
+                Next
+                DGVCRZ.Rows(NDKN - 1).Cells(13).Value = TETADE(NDKN)
+                DGVCRZ.Rows(NDKN - 1).Cells(14).Value = TETAF(NDKN)
+            Loop
+            EXCEL.Quit()
+            MsgBox("ARQUIVO IMPORTADO COM SUCESSO!")
+        Else
+            MsgBox("ARQUIVO NÃO ENCONTRADO!")
+        End If
+    End Sub
+
+    ' A cell of the sheet as text, "" where it is empty.
+    Private Function CELULA(ByVal PLANILHA As Object, ByVal LINHA As Integer, ByVal COLUNA As Integer) As String
+        Return Trim(CStr(PLANILHA.Cells(LINHA, COLUNA).Value))
+    End Function
 End Class
