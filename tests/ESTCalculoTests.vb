@@ -111,24 +111,9 @@ Public Class ESTCalculoTests
 
     <Fact>
     Public Sub VideoAula()
-        Dim VIDEO As String = IO.Path.Combine(PASTAPROGRAMA, "VDAEST.WMV")
-        Dim REGISTRO As String = IO.Path.Combine(PASTAPROGRAMA, "COMSPEC.LOG")
-        NOVAPASTA()
-        IO.File.Delete(REGISTRO)
-        IO.File.Delete(VIDEO)
-        Environment.SetEnvironmentVariable("COMSPEC", IO.Path.Combine(PASTAPROGRAMA, "SISNAV2000.Tests.exe"))
-        RODAR(Sub()
-                  Dim F As FRMEST = ESTTests.ABRIR()
-                  F.BTVDA.PerformClick()
-                  IO.File.WriteAllText(VIDEO, "")
-                  F.BTVDA.PerformClick()
-              End Sub)
+        Dim COMANDO As String = PEDIRVIDEOAULA("VDAEST.WMV", AddressOf ESTTests.ABRIR, Function(F) CType(F, FRMEST).BTVDA)
         Assert.Equal({"ARQUIVO NOVO, CRIADO COM SUCESSO!", "ARQUIVO NÃO ENCONTRADO!"}, MENSAGENS)
-        For K As Integer = 1 To 100
-            If IO.File.Exists(REGISTRO) Then Exit For
-            Threading.Thread.Sleep(100)
-        Next
-        Assert.Equal("/C START  " & PASTAPROGRAMA & "\VDAEST.WMV" & vbLf, IO.File.ReadAllText(REGISTRO))
+        Assert.Equal("/C START  " & PASTAPROGRAMA & "\VDAEST.WMV" & vbLf, COMANDO)
     End Sub
 
 End Class

@@ -112,24 +112,9 @@ Public Class HIDTests
 
     <Fact>
     Public Sub VideoAula()
-        Dim VIDEO As String = IO.Path.Combine(Application.StartupPath, "VDAHID.WMV")
-        Dim REGISTRO As String = IO.Path.Combine(Application.StartupPath, "COMSPEC.LOG")
-        NOVAPASTA()
-        IO.File.Delete(REGISTRO)
-        IO.File.Delete(VIDEO)
-        Environment.SetEnvironmentVariable("COMSPEC", IO.Path.Combine(Application.StartupPath, "SISNAV2000.Tests.exe"))
-        RODAR(Sub()
-                  Dim F As FRMHID = ABRIR()
-                  F.BTVDA.PerformClick()
-                  IO.File.WriteAllText(VIDEO, "")
-                  F.BTVDA.PerformClick()
-              End Sub)
+        Dim COMANDO As String = PEDIRVIDEOAULA("VDAHID.WMV", AddressOf ABRIR, Function(F) CType(F, FRMHID).BTVDA)
         Assert.Equal({"ARQUIVO NOVO, CRIADO COM SUCESSO!", "ARQUIVO NÃO ENCONTRADO!"}, MENSAGENS)
-        For K As Integer = 1 To 100
-            If IO.File.Exists(REGISTRO) Then Exit For
-            Threading.Thread.Sleep(100)
-        Next
-        Assert.Equal("/C START  " & Application.StartupPath & "\VDAHID.WMV" & vbLf, IO.File.ReadAllText(REGISTRO))
+        Assert.Equal("/C START  " & Application.StartupPath & "\VDAHID.WMV" & vbLf, COMANDO)
     End Sub
 
 End Class

@@ -54,6 +54,28 @@ End Module
 ' Stands in for the command interpreter (COMSPEC) in the tests that look at what the program asks
 ' it: this test assembly, run as a program, writes its command line into COMSPEC.LOG beside it.
 Module COMSPECREGISTRO
+    ' VIDEO AULA of a form, first without its video file (VDA) in the program's folder, then with it;
+    ' gives what the command interpreter was asked.
+    Public Function PEDIRVIDEOAULA(ByVal VDA As String, ByVal ABRIR As Func(Of Form), ByVal BTVDA As Func(Of Form, Button)) As String
+        Dim VIDEO As String = IO.Path.Combine(Application.StartupPath, VDA)
+        Dim REGISTRO As String = IO.Path.Combine(Application.StartupPath, "COMSPEC.LOG")
+        NOVAPASTA()
+        IO.File.Delete(REGISTRO)
+        IO.File.Delete(VIDEO)
+        Environment.SetEnvironmentVariable("COMSPEC", IO.Path.Combine(Application.StartupPath, "SISNAV2000.Tests.exe"))
+        RODAR(Sub()
+                  Dim F As Form = ABRIR()
+                  BTVDA(F).PerformClick()
+                  IO.File.WriteAllText(VIDEO, "")
+                  BTVDA(F).PerformClick()
+              End Sub)
+        For K As Integer = 1 To 100
+            If IO.File.Exists(REGISTRO) Then Exit For
+            Threading.Thread.Sleep(100)
+        Next
+        Return IO.File.ReadAllText(REGISTRO)
+    End Function
+
     Sub Main(ByVal ARGS() As String)
         IO.File.AppendAllText(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "COMSPEC.LOG"), String.Join(" ", ARGS) & vbLf)
     End Sub
