@@ -149,7 +149,7 @@ Partial Public Class FRMEST
         PrintLine(1, COLUNA(TXTLPP.Text, 8) & COLUNA(TXTBOCA.Text, 8) & COLUNA(TXTPONTAL.Text, 8) & COLUNA(TXTCALADO.Text, 8) & _
                      COLUNA(TXTPALAGX.Text, 8) & COLUNA(TXTPALAGY.Text, 8) & COLUNA(TXTPALAGZ.Text, 8))
         ' Hydrostatic table: a count line, then one line per draft.
-        NPHID = DGVHID.Rows.Count - IIf(DGVHID.AllowUserToAddRows, 1, 0)
+        NPHID = NLINHAS(DGVHID)
         PrintLine(1, COLUNA(NPHID, 2))
         For K = 1 To NPHID
             LINHA = ""
@@ -160,7 +160,7 @@ Partial Public Class FRMEST
         Next
         ' Cross curves: counts, the NAKN angles, the displacements, a KN line per displacement,
         ' then Teta De and Teta F (grid columns 13 and 14).
-        NDKN = DGVCRZ.Rows.Count - IIf(DGVCRZ.AllowUserToAddRows, 1, 0)
+        NDKN = NLINHAS(DGVCRZ)
         PrintLine(1, COLUNA(NAKN, 2) & " " & COLUNA(NDKN, 2))
         LINHA = ""
         For K = 1 To NAKN
@@ -193,11 +193,10 @@ Partial Public Class FRMEST
         PrintLine(1, COLUNA(TXTVSER.Text, 8) & COLUNA(TXTBPULL.Text, 8) & COLUNA(TXTBGATO.Text, 8))
         ' DGVLDA and DGVEXP: a count line, then three lines, line K holding column K of every row.
         For Each DGV As DataGridView In New DataGridView() {DGVLDA, DGVEXP}
-            NLIN = DGV.Rows.Count - IIf(DGV.AllowUserToAddRows, 1, 0)
-            PrintLine(1, COLUNA(NLIN, 2))
+            PrintLine(1, COLUNA(NLINHAS(DGV), 2))
             For K = 0 To 2
                 LINHA = ""
-                For J = 1 To NLIN
+                For J = 1 To NLINHAS(DGV)
                     LINHA = LINHA & COLUNA(DGV.Rows(J - 1).Cells(K).Value, 8)
                 Next
                 PrintLine(1, LINHA)
@@ -215,7 +214,7 @@ Partial Public Class FRMEST
         ' DADOS.SUP: the count, then per row a 20-column name and ten 10-column fields.
         ARQSUP = VSXPROJ & "\DADOS.SUP"
         FileOpen(5, ARQSUP, OpenMode.Output)
-        NSUP = DGVSUP.Rows.Count - IIf(DGVSUP.AllowUserToAddRows, 1, 0)
+        NSUP = NLINHAS(DGVSUP)
         PrintLine(5, CStr(NSUP))
         For K = 0 To NSUP - 1
             LINHA = LSet(Trim(CStr(DGVSUP.Rows(K).Cells(0).Value)), 20)

@@ -678,10 +678,7 @@ Partial Public Class FRMHID
         '*****************************************************************************************
         ' Sections: a Z row and a Y row each in DGVBAL. The thickness column gives the runs: a line
         ' per run of equal thickness, with the last section of that run.
-        XNB = "0"
-        For Each ROW As DataGridViewRow In DGVBAL.Rows
-            If CStr(ROW.Cells(5).Value) = "Z" Then XNB = CStr(CInt(XNB) + 1)
-        Next
+        XNB = CStr(DGVBAL.Rows.Cast(Of DataGridViewRow).Count(Function(ROW) CStr(ROW.Cells(5).Value) = "Z"))
         For K As Integer = 1 To CInt(XNB)
             XESPB(K) = Trim(DGVBAL.Rows(2 * K - 2).Cells(2).Value)
             If K > 1 AndAlso XESPB(K) <> XESPB(K - 1) Then RUNS.Add(CAMPO(XESPB(K - 1)) & CAMPO(K - 1))
@@ -693,7 +690,7 @@ Partial Public Class FRMHID
         Next
 
         '*****************************************************************************************
-        XNEL = CStr(DGVESPL.Rows.Count - IIf(DGVESPL.AllowUserToAddRows, 1, 0))
+        XNEL = CStr(NLINHAS(DGVESPL))
         PrintLine(1, CAMPO(XNL) & CAMPO(XNEL) & CAMPO(TXTDISTLB.Text))
         For K As Integer = 1 To CInt(XNEL)
             PrintLine(1, CAMPO(DGVESPL.Rows(K - 1).Cells(0).Value) & CAMPO(DGVESPL.Rows(K - 1).Cells(1).Value))

@@ -40,4 +40,9 @@ Module MODSISNAV
         Return RSet(Trim(CStr(VALOR)), N)
     End Function
 
+    'AS LINHAS DE DADOS DA GRADE, SEM A LINHA NOVA DO FIM
+    Public Function NLINHAS(ByVal DGV As DataGridView) As Integer
+        Return DGV.Rows.Count - IIf(DGV.AllowUserToAddRows, 1, 0)
+    End Function
+
 End Module
