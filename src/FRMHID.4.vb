@@ -591,6 +591,8 @@ Partial Public Class FRMHID
                 DGVCONR.Rows(0).Cells(K + 2).Value = XCRZ(K)
                 XCRX(K) = STRX2(K - 1)
                 DGVCONR.Rows(1).Cells(K + 2).Value = XCRX(K)
+                XCRY(K) = STRX3(K - 1)
+                DGVCONR.Rows(2).Cells(K + 2).Value = XCRY(K)
             Next
 
             '*****************************************************************************************
@@ -622,6 +624,8 @@ Partial Public Class FRMHID
                 DGVCONV.Rows(0).Cells(K + 2).Value = XCVZ(K)
                 XCVX(K) = STRX2(K - 1)
                 DGVCONV.Rows(1).Cells(K + 2).Value = XCVX(K)
+                XCVY(K) = STRX3(K - 1)
+                DGVCONV.Rows(2).Cells(K + 2).Value = XCVY(K)
             Next
 
             '*****************************************************************************************

@@ -105,6 +105,8 @@ Public Class HIDTests
                   Assert.Equal("2.000", F.DGVBAL.Rows(2).Cells(7).Value)
                   Assert.Equal("2.500", F.DGVBAL.Rows(3).Cells(7).Value)
                   Assert.Equal("6.0", F.DGVCONR.Rows(1).Cells(4).Value)
+                  Assert.Equal("0.7", F.DGVCONR.Rows(2).Cells(4).Value)
+                  Assert.Equal("2.0", F.DGVCONV.Rows(2).Cells(3).Value)
                   Assert.Equal("0.200", F.DGVCONS.Rows(0).Cells(1).Value)
               End Sub)
         Assert.Equal({"ARQUIVO NOVO, CRIADO COM SUCESSO!", "ARQUIVO NÃO ENCONTRADO!", "ARQUIVO IMPORTADO COM SUCESSO!"}, MENSAGENS)
