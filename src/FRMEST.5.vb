@@ -303,6 +303,6 @@ Partial Public Class FRMEST
 
     ' A cell of the sheet as text, "" where it is empty.
     Private Function CELULA(ByVal PLANILHA As Object, ByVal LINHA As Integer, ByVal COLUNA As Integer) As String
-        Return Trim(CStr(PLANILHA.Cells(LINHA, COLUNA).Value))
+        Return Trim(Convert.ToString(PLANILHA.Cells(LINHA, COLUNA).Value, Globalization.CultureInfo.InvariantCulture))
     End Function
 End Class

@@ -30,6 +30,8 @@ Public Class ESTCalculoTests
             New Object() {2.5, 280.0, 1.15, 4.7, 10.15, 10.35, 19.8, 5.4}})
         Dim LINHAS As String() = Nothing
         RODAR(Sub()
+                  ' As on a machine set to Portuguese (Brazil): a decimal comma in the culture.
+                  Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("pt-BR")
                   Dim F As FRMEST = ESTTests.ABRIR()
                   F.CMDIMPDHIDXLS.PerformClick()
                   Assert.Equal("280", F.DGVHID.Rows(1).Cells(1).Value)
