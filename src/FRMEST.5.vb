@@ -97,6 +97,9 @@ Partial Public Class FRMEST
             For I = 1 To NAKN
                 ANGKN(I) = Mid(LINHA, (I * 8) - 7, 8)
             Next
+            For K = 1 To 12
+                DGVCRZ.Columns(K).HeaderCell.Value = IIf(K <= NAKN, Trim(ANGKN(K)), "")
+            Next
             LINHA = LineInput(3)
             For K = 1 To Val(NDKN)
                 DESLKN(CInt(K)) = Trim(Mid(LINHA, CInt((K * 8) - 7), 8))

@@ -223,6 +223,7 @@ Public Class ESTTests
                   IO.File.WriteAllLines(PASTA & "/DCRZ.EST", {" 3  2", "      10      20      30", "   150.0   350.0",
                       "    0.55    1.05    1.40", "    0.45    0.95    1.30", "      26      31", "      81      86"})
                   F.CMDIMPCRZ.PerformClick()
+                  Assert.Equal({"10", "20", "30", ""}, Enumerable.Range(1, 4).Select(Function(K) F.DGVCRZ.Columns(K).HeaderCell.Value))
                   F.BTSALVAR.PerformClick()
                   F.Close()
                   F = ABRIR()
