@@ -79,6 +79,7 @@ Public Class ESTTests
         IO.File.WriteAllLines(NOVAPASTA() & "/DADOS.EST", DADOSEST)
         RODAR(Sub()
                   Dim F As FRMEST = ABRIR()
+                  Assert.False(F.LB1.Bounds.IntersectsWith(F.BT2.Bounds), "LB1 " & F.LB1.Bounds.ToString() & " cobre BT2")
                   F.BT1.PerformClick()
                   Assert.StartsWith("1/2;CONDICAO 1", CONDICAO(F))
                   F.BT2.PerformClick()
