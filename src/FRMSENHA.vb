@@ -75,23 +75,26 @@ Public Class FRMSENHA
 
                 CN.ConnectionString = "Provider=Microsoft.Jet.OleDb.4.0; Data Source=" & Application.StartupPath & "\SISNAV2000.mdb"
                 CN.Open()
-                STR = "SELECT * FROM CADNOMES WHERE NOME=?"
-                CMD = New System.Data.OleDb.OleDbCommand(STR, CN)
-                CMD.Parameters.AddWithValue("NOME", TXTVNOME.Text)
-                DR = CMD.ExecuteReader
-                If DR.Read = True Then
-                    If TXTVSENHA.Text = DR.Item("SENHA") Then
-                        FLAG = False
-                        Me.Close()
+                Try
+                    STR = "SELECT * FROM CADNOMES WHERE NOME=?"
+                    CMD = New System.Data.OleDb.OleDbCommand(STR, CN)
+                    CMD.Parameters.AddWithValue("NOME", TXTVNOME.Text)
+                    DR = CMD.ExecuteReader
+                    If DR.Read = True Then
+                        If SENHAHASH(TXTVSENHA.Text, DR.Item("SENHA")) = DR.Item("SENHA") Then
+                            FLAG = False
+                            Me.Close()
+                        Else
+                            MsgBox("SENHA INVALIDA! TENTE NOVAMENTE.", MsgBoxStyle.Critical, "Acesso Negado")
+                            TXTVSENHA.Focus()
+                        End If
                     Else
-                        MsgBox("SENHA INVALIDA! TENTE NOVAMENTE.", MsgBoxStyle.Critical, "Acesso Negado")
-                        TXTVSENHA.Focus()
+                        MsgBox("NOME NÃO CADASTRADO! TENTE NOVAMENTE.", MsgBoxStyle.Critical, "Acesso Negado")
+                        TXTVNOME.Focus()
                     End If
-                Else
-                    MsgBox("NOME NÃO CADASTRADO! TENTE NOVAMENTE.", MsgBoxStyle.Critical, "Acesso Negado")
-                    TXTVNOME.Focus()
-                End If
-                CN.Close()
+                Finally
+                    CN.Close()
+                End Try
             End If
         End If
     End Sub

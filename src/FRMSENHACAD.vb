@@ -15,7 +15,7 @@ Public Class FRMSENHACAD
             CN.Open()
             Dim CMD As New OleDbCommand("INSERT INTO CADNOMES (NOME, SENHA) VALUES (?, ?)", CN)
             CMD.Parameters.AddWithValue("NOME", TXTNOME.Text)
-            CMD.Parameters.AddWithValue("SENHA", TXTSENHA.Text)
+            CMD.Parameters.AddWithValue("SENHA", SENHAHASH(TXTSENHA.Text))
             CMD.ExecuteNonQuery()
             CN.Close()
             MsgBox("NOME CADASTRADO COM SUCESSO!")

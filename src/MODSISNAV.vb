@@ -28,6 +28,19 @@ Module MODSISNAV
         End If
     End Sub
 
+    'A SENHA GUARDADA EM CADNOMES: SAL ALEATÓRIO DE 16 BYTES E PBKDF2 DA SENHA, EM BASE64. COM A
+    'SENHA GUARDADA, REFAZ O CÁLCULO COM O SAL DELA, PARA CONFERIR
+    Public Function SENHAHASH(ByVal SENHA As String, Optional ByVal GUARDADA As String = "") As String
+        Dim SAL(15) As Byte
+        If GUARDADA = "" Then
+            Security.Cryptography.RandomNumberGenerator.Create().GetBytes(SAL)
+        Else
+            Array.Copy(Convert.FromBase64String(GUARDADA), SAL, 16)
+        End If
+        Dim HASH() As Byte = New Security.Cryptography.Rfc2898DeriveBytes(SENHA, SAL, 10000).GetBytes(20)
+        Return Convert.ToBase64String(SAL.Concat(HASH).ToArray())
+    End Function
+
     'UM VALOR DAS LINHAS LIDAS POR SPLIT: UM ESPAÇO E 7 COLUNAS; VAZIO ESCREVE 0.000
     Public Function CAMPO(ByVal VALOR As Object) As String
         Dim TEXTO As String = Trim(CStr(VALOR))

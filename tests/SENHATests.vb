@@ -26,18 +26,23 @@ Public Class SENHATests
     <Fact>
     Public Sub AdminCadastraUmNomeQueEntaoEntra()
         Dim NOME As String = "U" & Guid.NewGuid().ToString("N")
+        Dim SENHA As String = "S" & Guid.NewGuid().ToString("N")
         Dim ENTROU As Boolean
         RODAR(Sub()
                   Assert.False(ACESSAR("admin", "<ADMIN_PASSWORD>"))
-                  ENTROU = ACESSAR(NOME, "123")
+                  ENTROU = ACESSAR(NOME, SENHA)
               End Sub,
               Sub(CAD)
                   CType(CAD, FRMSENHACAD).TXTNOME.Text = NOME
-                  CType(CAD, FRMSENHACAD).TXTSENHA.Text = "123"
+                  CType(CAD, FRMSENHACAD).TXTSENHA.Text = SENHA
                   CType(CAD, FRMSENHACAD).CMDCADASTRAR.PerformClick()
               End Sub)
         Assert.True(ENTROU)
         Assert.Equal({"NOME CADASTRADO COM SUCESSO!"}, MENSAGENS)
+        ' The database holds the name, not the password as typed.
+        Dim BANCO As String = Text.Encoding.ASCII.GetString(IO.File.ReadAllBytes(IO.Path.Combine(Application.StartupPath, "SISNAV2000.mdb")))
+        Assert.Contains(NOME, BANCO)
+        Assert.DoesNotContain(SENHA, BANCO)
     End Sub
 
     <Fact>
