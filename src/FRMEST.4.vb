@@ -316,11 +316,19 @@ Partial Public Class FRMEST
                     PLDA(K, J) = K + J
                 Next
             Next
+            DGVLDA.Rows.Clear()
+            For J = 1 To NPLDA
+                DGVLDA.Rows.Add(PLDA(1, J), PLDA(2, J), PLDA(3, J))
+            Next
             NPEXP = 3
             For K = 1 To 3
                 For J = 1 To NPEXP
                     PEXP(K, J) = K + J
                 Next
+            Next
+            DGVEXP.Rows.Clear()
+            For J = 1 To NPEXP
+                DGVEXP.Rows.Add(PEXP(1, J), PEXP(2, J), PEXP(3, J))
             Next
 
             ' The default condition uses the same layout the reader expects: two title lines, then

@@ -183,6 +183,9 @@ Public Class ESTTests
         NOVAPASTA()
         RODAR(Sub()
                   Dim F As FRMEST = ABRIR()
+                  For Each G As DataGridView In {F.DGVLDA, F.DGVEXP}
+                      Assert.Equal({"2", "3", "4"}, G.Rows(0).Cells.Cast(Of DataGridViewCell).Select(Function(C) CStr(C.Value)))
+                  Next
                   F.BTSALVAR.PerformClick()
                   F.Close()
                   F = ABRIR()
