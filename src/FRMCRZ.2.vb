@@ -89,172 +89,175 @@ Partial Public Class FRMCRZ
             ' File number 1 stays in use until FileClose. CMDIMPDHID_Click uses number 2 so the
             ' two readers do not share a channel.
             FileOpen(1, ARQCRZ, OpenMode.Input)
-            TAB.SelectedTab = TAB1
-            LINHA1 = LineInput(1)
-            If TESTE = True Then MsgBox(LINHA1)
-            ' The first line is fixed-column. Characters 1 to 8 are single-character fields,
-            ' column 9 is skipped, column 10 is ITAB, and columns 11 to 80 are the description. On
-            ' a short line, Mid returns whatever is left, or an empty string.
-            ISAIDA = Mid(LINHA1, 1, 1)
-            IARQ = Mid(LINHA1, 2, 1)
-            ILMB = Mid(LINHA1, 3, 1)
-            ILING = Mid(LINHA1, 4, 1)
-            IRELS = Mid(LINHA1, 5, 1)
-            ICORRV = Mid(LINHA1, 6, 1)
-            IESC = Mid(LINHA1, 7, 1)
-            ICALC = Mid(LINHA1, 8, 1)
-            ITAB = Mid(LINHA1, 10, 1)
-            DESCR = Mid(LINHA1, 11, 70)
-            TXTB1.Text = ISAIDA
-            TXTB2.Text = IARQ
-            TXTB3.Text = ILMB
-            TXTB4.Text = ILING
-            TXTB5.Text = IRELS
-            TXTB6.Text = ICORRV
-            TXTB7.Text = IESC
-            TXTB8.Text = ICALC
-            TXTB10.Text = ITAB
-            TXTDESCR.Text = DESCR
-            LINHA2 = LineInput(1)
-            If TESTE = True Then MsgBox(LINHA2)
-            ' Only the space character separates fields, and runs of spaces collapse. A tab is not
-            ' a separator. This line must have at least five tokens or STRX(4) throws.
-            STRX = LINHA2.Split(New Char() {" "c}, StringSplitOptions.RemoveEmptyEntries)
-            XLPP = STRX(0)
-            XBOCA = STRX(1)
-            XPONTA = STRX(2)
-            XCALADO = STRX(3)
-            XDENS = STRX(4)
-            TXTLPP.Text = XLPP
-            TXTBOCA.Text = XBOCA
-            TXTPONTAL.Text = XPONTA
-            TXTCALADO.Text = XCALADO
-            TXTDENS.Text = XDENS
-            LINHA3 = LineInput(1)
-            If TESTE = True Then MsgBox(LINHA3)
-            STRX = LINHA3.Split(New Char() {" "c}, StringSplitOptions.RemoveEmptyEntries)
-            XDESLI = STRX(0)
-            XDESLF = STRX(1)
-            XPASSOT = STRX(2)
-            XPASSOD = STRX(3)
-            TXTDESLI.Text = XDESLI
-            TXTDESLF.Text = XDESLF
-            TXTPASSOT.Text = XPASSOT
-            TXTPASSOD.Text = XPASSOD
-            ' The fourth line gives the counts NB, NL, NLC and NA. They set how many tokens are
-            ' read from the next lines and how many section blocks follow. CInt throws on blank or
-            ' non-numeric text, and it rounds a fractional count to the nearest integer.
-            LINHA = LineInput(1)
-            If TESTE = True Then MsgBox(LINHA)
-            STRX = LINHA.Split(New Char() {" "c}, StringSplitOptions.RemoveEmptyEntries)
-            XNB = STRX(0)
-            XNL = STRX(1)
-            XNLC = STRX(2)
-            XNA = STRX(3)
-            TXTNB.Text = XNB
-            TXTNL.Text = XNL
-            TXTNLC.Text = XNLC
-            TXTNA.Text = XNA
-            ' The rows are cleared before one row is added, so row 0 is always the single row that
-            ' holds the list. The grid needs at least XNB columns.
-            DGVX.Rows.Clear()
-            LINHA = LineInput(1)
-            If TESTE = True Then MsgBox(LINHA)
-            STRX = LINHA.Split(New Char() {" "c}, StringSplitOptions.RemoveEmptyEntries)
-            DGVX.Rows.Add()
-            For I As Integer = 1 To CInt(XNB)
-                XXX(I) = STRX(I - 1)
-                DGVX.Rows(0).Cells(I - 1).Value = XXX(I)
-            Next
-            DGVZ.Rows.Clear()
-            LINHA = LineInput(1)
-            STRX = LINHA.Split(New Char() {" "c}, StringSplitOptions.RemoveEmptyEntries)
-            DGVZ.Rows.Add()
-            For I As Integer = 1 To CInt(XNL)
-                XZ(I) = STRX(I - 1)
-                DGVZ.Rows(0).Cells(I - 1).Value = XZ(I)
-            Next
-            DGVZC.Rows.Clear()
-            LINHA = LineInput(1)
-            STRX = LINHA.Split(New Char() {" "c}, StringSplitOptions.RemoveEmptyEntries)
-            DGVZC.Rows.Add()
-            For I As Integer = 1 To CInt(XNLC)
-                XZC(I) = STRX(I - 1)
-                DGVZC.Rows(0).Cells(I - 1).Value = XZC(I)
-            Next
-            DGVANG.Rows.Clear()
-            LINHA = LineInput(1)
-            STRX = LINHA.Split(New Char() {" "c}, StringSplitOptions.RemoveEmptyEntries)
-            DGVANG.Rows.Add()
-            For I As Integer = 1 To CInt(XNA)
-                XANG(I) = STRX(I - 1)
-                DGVANG.Rows(0).Cells(I - 1).Value = XANG(I)
-            Next
-            '---------------------------------------------------------
-            KK = 0
-            ' Each of the XNB sections takes two file lines and two grid rows, Z first and then Y,
-            ' so KK goes up by 2 per section. Section M lands in rows 2M-2 and 2M-1; for example,
-            ' section 3 fills rows 4 and 5.
-            DGVBAL.Rows.Clear()
-            For M As Integer = 1 To CInt(XNB)
+            Try
+                TAB.SelectedTab = TAB1
                 LINHA1 = LineInput(1)
-                STRX1 = LINHA1.Split(New Char() {" "c}, StringSplitOptions.RemoveEmptyEntries)
-                ' The first line of a section starts with the point count NPLD and then IGB, so
-                ' its Z values begin at token 2. That is why the loop below reads STRX1(J + 1).
-                NPLD = STRX1(0)
-                IGB = STRX1(1)
-                ' The second line of a section holds only the NPLD Y values, starting at token 0.
-                ' It must have at least NPLD tokens or STRX2(J - 1) throws.
+                If TESTE = True Then MsgBox(LINHA1)
+                ' The first line is fixed-column. Characters 1 to 8 are single-character fields,
+                ' column 9 is skipped, column 10 is ITAB, and columns 11 to 80 are the description. On
+                ' a short line, Mid returns whatever is left, or an empty string.
+                ISAIDA = Mid(LINHA1, 1, 1)
+                IARQ = Mid(LINHA1, 2, 1)
+                ILMB = Mid(LINHA1, 3, 1)
+                ILING = Mid(LINHA1, 4, 1)
+                IRELS = Mid(LINHA1, 5, 1)
+                ICORRV = Mid(LINHA1, 6, 1)
+                IESC = Mid(LINHA1, 7, 1)
+                ICALC = Mid(LINHA1, 8, 1)
+                ITAB = Mid(LINHA1, 10, 1)
+                DESCR = Mid(LINHA1, 11, 70)
+                TXTB1.Text = ISAIDA
+                TXTB2.Text = IARQ
+                TXTB3.Text = ILMB
+                TXTB4.Text = ILING
+                TXTB5.Text = IRELS
+                TXTB6.Text = ICORRV
+                TXTB7.Text = IESC
+                TXTB8.Text = ICALC
+                TXTB10.Text = ITAB
+                TXTDESCR.Text = DESCR
                 LINHA2 = LineInput(1)
-                STRX2 = LINHA2.Split(New Char() {" "c}, StringSplitOptions.RemoveEmptyEntries)
-                DGVBAL.Rows.Add()
-                ' Grid columns are 0 to 4 for the section fields and the Z/Y label, and point J
-                ' goes in column J + 4. DGVBAL therefore needs at least NPLD + 5 columns.
-                DGVBAL.Rows(KK).Cells(0).Value = IB
-                DGVBAL.Rows(KK).Cells(2).Value = IGB
-                DGVBAL.Rows(KK).Cells(3).Value = NPLD
-                DGVBAL.Rows(KK).Cells(4).Value = "Z"
-                For J As Integer = 1 To CInt(NPLD)
-                    BALZ(M, J) = STRX1(J + 1)
-                    DGVBAL.Rows(KK).Cells(J + 4).Value = BALZ(M, J)
+                If TESTE = True Then MsgBox(LINHA2)
+                ' Only the space character separates fields, and runs of spaces collapse. A tab is not
+                ' a separator. This line must have at least five tokens or STRX(4) throws.
+                STRX = LINHA2.Split(New Char() {" "c}, StringSplitOptions.RemoveEmptyEntries)
+                XLPP = STRX(0)
+                XBOCA = STRX(1)
+                XPONTA = STRX(2)
+                XCALADO = STRX(3)
+                XDENS = STRX(4)
+                TXTLPP.Text = XLPP
+                TXTBOCA.Text = XBOCA
+                TXTPONTAL.Text = XPONTA
+                TXTCALADO.Text = XCALADO
+                TXTDENS.Text = XDENS
+                LINHA3 = LineInput(1)
+                If TESTE = True Then MsgBox(LINHA3)
+                STRX = LINHA3.Split(New Char() {" "c}, StringSplitOptions.RemoveEmptyEntries)
+                XDESLI = STRX(0)
+                XDESLF = STRX(1)
+                XPASSOT = STRX(2)
+                XPASSOD = STRX(3)
+                TXTDESLI.Text = XDESLI
+                TXTDESLF.Text = XDESLF
+                TXTPASSOT.Text = XPASSOT
+                TXTPASSOD.Text = XPASSOD
+                ' The fourth line gives the counts NB, NL, NLC and NA. They set how many tokens are
+                ' read from the next lines and how many section blocks follow. CInt throws on blank or
+                ' non-numeric text, and it rounds a fractional count to the nearest integer.
+                LINHA = LineInput(1)
+                If TESTE = True Then MsgBox(LINHA)
+                STRX = LINHA.Split(New Char() {" "c}, StringSplitOptions.RemoveEmptyEntries)
+                XNB = STRX(0)
+                XNL = STRX(1)
+                XNLC = STRX(2)
+                XNA = STRX(3)
+                TXTNB.Text = XNB
+                TXTNL.Text = XNL
+                TXTNLC.Text = XNLC
+                TXTNA.Text = XNA
+                ' The rows are cleared before one row is added, so row 0 is always the single row that
+                ' holds the list. The grid needs at least XNB columns.
+                DGVX.Rows.Clear()
+                LINHA = LineInput(1)
+                If TESTE = True Then MsgBox(LINHA)
+                STRX = LINHA.Split(New Char() {" "c}, StringSplitOptions.RemoveEmptyEntries)
+                DGVX.Rows.Add()
+                For I As Integer = 1 To CInt(XNB)
+                    XXX(I) = STRX(I - 1)
+                    DGVX.Rows(0).Cells(I - 1).Value = XXX(I)
                 Next
-                KK = KK + 1
-                DGVBAL.Rows.Add()
-                DGVBAL.Rows(KK).Cells(0).Value = IB
-                DGVBAL.Rows(KK).Cells(1).Value = NB
-                DGVBAL.Rows(KK).Cells(2).Value = IGB
-                DGVBAL.Rows(KK).Cells(3).Value = NPLD
-                DGVBAL.Rows(KK).Cells(4).Value = "Y"
-                For J As Integer = 1 To CInt(NPLD)
-                    BALY(M, J) = STRX2(J - 1)
-                    DGVBAL.Rows(KK).Cells(J + 4).Value = BALY(M, J)
+                DGVZ.Rows.Clear()
+                LINHA = LineInput(1)
+                STRX = LINHA.Split(New Char() {" "c}, StringSplitOptions.RemoveEmptyEntries)
+                DGVZ.Rows.Add()
+                For I As Integer = 1 To CInt(XNL)
+                    XZ(I) = STRX(I - 1)
+                    DGVZ.Rows(0).Cells(I - 1).Value = XZ(I)
                 Next
-                KK = KK + 1
-            Next
-            ' This line is read only after all the section blocks. It holds one value per section,
-            ' XNB tokens in total.
-            DGVSUPC.Rows.Clear()
-            LINHA = LineInput(1)
-            STRX = LINHA.Split(New Char() {" "c}, StringSplitOptions.RemoveEmptyEntries)
-            DGVSUPC.Rows.Add()
-            For I As Integer = 1 To CInt(XNB)
-                XSUPC(I) = STRX(I - 1)
-                DGVSUPC.Rows(0).Cells(I - 1).Value = XSUPC(I)
-            Next
-            ' The last two lines each give one reference point as a Y then a Z value.
-            LINHA = LineInput(1)
-            STRX = LINHA.Split(New Char() {" "c}, StringSplitOptions.RemoveEmptyEntries)
-            YCOOR1 = STRX(0)
-            ZCOOR1 = STRX(1)
-            TXTYCOOR1.Text = YCOOR1
-            TXTZCOOR1.Text = ZCOOR1
-            LINHA = LineInput(1)
-            STRX = LINHA.Split(New Char() {" "c}, StringSplitOptions.RemoveEmptyEntries)
-            YCOOR2 = STRX(0)
-            ZCOOR2 = STRX(1)
-            TXTYCOOR2.Text = YCOOR2
-            TXTZCOOR2.Text = ZCOOR2
-            FileClose(1)
+                DGVZC.Rows.Clear()
+                LINHA = LineInput(1)
+                STRX = LINHA.Split(New Char() {" "c}, StringSplitOptions.RemoveEmptyEntries)
+                DGVZC.Rows.Add()
+                For I As Integer = 1 To CInt(XNLC)
+                    XZC(I) = STRX(I - 1)
+                    DGVZC.Rows(0).Cells(I - 1).Value = XZC(I)
+                Next
+                DGVANG.Rows.Clear()
+                LINHA = LineInput(1)
+                STRX = LINHA.Split(New Char() {" "c}, StringSplitOptions.RemoveEmptyEntries)
+                DGVANG.Rows.Add()
+                For I As Integer = 1 To CInt(XNA)
+                    XANG(I) = STRX(I - 1)
+                    DGVANG.Rows(0).Cells(I - 1).Value = XANG(I)
+                Next
+                '---------------------------------------------------------
+                KK = 0
+                ' Each of the XNB sections takes two file lines and two grid rows, Z first and then Y,
+                ' so KK goes up by 2 per section. Section M lands in rows 2M-2 and 2M-1; for example,
+                ' section 3 fills rows 4 and 5.
+                DGVBAL.Rows.Clear()
+                For M As Integer = 1 To CInt(XNB)
+                    LINHA1 = LineInput(1)
+                    STRX1 = LINHA1.Split(New Char() {" "c}, StringSplitOptions.RemoveEmptyEntries)
+                    ' The first line of a section starts with the point count NPLD and then IGB, so
+                    ' its Z values begin at token 2. That is why the loop below reads STRX1(J + 1).
+                    NPLD = STRX1(0)
+                    IGB = STRX1(1)
+                    ' The second line of a section holds only the NPLD Y values, starting at token 0.
+                    ' It must have at least NPLD tokens or STRX2(J - 1) throws.
+                    LINHA2 = LineInput(1)
+                    STRX2 = LINHA2.Split(New Char() {" "c}, StringSplitOptions.RemoveEmptyEntries)
+                    DGVBAL.Rows.Add()
+                    ' Grid columns are 0 to 4 for the section fields and the Z/Y label, and point J
+                    ' goes in column J + 4. DGVBAL therefore needs at least NPLD + 5 columns.
+                    DGVBAL.Rows(KK).Cells(0).Value = IB
+                    DGVBAL.Rows(KK).Cells(2).Value = IGB
+                    DGVBAL.Rows(KK).Cells(3).Value = NPLD
+                    DGVBAL.Rows(KK).Cells(4).Value = "Z"
+                    For J As Integer = 1 To CInt(NPLD)
+                        BALZ(M, J) = STRX1(J + 1)
+                        DGVBAL.Rows(KK).Cells(J + 4).Value = BALZ(M, J)
+                    Next
+                    KK = KK + 1
+                    DGVBAL.Rows.Add()
+                    DGVBAL.Rows(KK).Cells(0).Value = IB
+                    DGVBAL.Rows(KK).Cells(1).Value = NB
+                    DGVBAL.Rows(KK).Cells(2).Value = IGB
+                    DGVBAL.Rows(KK).Cells(3).Value = NPLD
+                    DGVBAL.Rows(KK).Cells(4).Value = "Y"
+                    For J As Integer = 1 To CInt(NPLD)
+                        BALY(M, J) = STRX2(J - 1)
+                        DGVBAL.Rows(KK).Cells(J + 4).Value = BALY(M, J)
+                    Next
+                    KK = KK + 1
+                Next
+                ' This line is read only after all the section blocks. It holds one value per section,
+                ' XNB tokens in total.
+                DGVSUPC.Rows.Clear()
+                LINHA = LineInput(1)
+                STRX = LINHA.Split(New Char() {" "c}, StringSplitOptions.RemoveEmptyEntries)
+                DGVSUPC.Rows.Add()
+                For I As Integer = 1 To CInt(XNB)
+                    XSUPC(I) = STRX(I - 1)
+                    DGVSUPC.Rows(0).Cells(I - 1).Value = XSUPC(I)
+                Next
+                ' The last two lines each give one reference point as a Y then a Z value.
+                LINHA = LineInput(1)
+                STRX = LINHA.Split(New Char() {" "c}, StringSplitOptions.RemoveEmptyEntries)
+                YCOOR1 = STRX(0)
+                ZCOOR1 = STRX(1)
+                TXTYCOOR1.Text = YCOOR1
+                TXTZCOOR1.Text = ZCOOR1
+                LINHA = LineInput(1)
+                STRX = LINHA.Split(New Char() {" "c}, StringSplitOptions.RemoveEmptyEntries)
+                YCOOR2 = STRX(0)
+                ZCOOR2 = STRX(1)
+                TXTYCOOR2.Text = YCOOR2
+                TXTZCOOR2.Text = ZCOOR2
+            Finally
+                FileClose(1)
+            End Try
             MsgBox("ARQUIVO ABERTO COM SUCESSO!")
         Else
             TAB.SelectedTab = TAB1
@@ -338,146 +341,149 @@ Partial Public Class FRMCRZ
         If (System.IO.File.Exists(ARQCRZ) = True) Then
             ' File number 2 keeps this reader apart from number 1, which SUBABRIRDADOS uses.
             FileOpen(2, ARQCRZ, OpenMode.Input)
-            ' The import switches to TAB3, while loading DADOS.CRZ selects TAB1.
-            TAB.SelectedTab = TAB3
-            LINHA1 = LineInput(2)
-            ISAIDA = Mid(LINHA1, 1, 1)
-            IARQ = Mid(LINHA1, 2, 1)
-            ILMB = Mid(LINHA1, 3, 1)
-            ILING = Mid(LINHA1, 4, 1)
-            IRELS = Mid(LINHA1, 5, 1)
-            ICORRV = Mid(LINHA1, 6, 1)
-            IESC = Mid(LINHA1, 7, 1)
-            ICALC = Mid(LINHA1, 8, 1)
-            ITAB = Mid(LINHA1, 10, 1)
-            DESCR = Mid(LINHA1, 11, 70)
-            TXTB1.Text = ISAIDA
-            TXTB2.Text = IARQ
-            TXTB3.Text = ILMB
-            TXTB4.Text = ILING
-            TXTB5.Text = IRELS
-            TXTB6.Text = ICORRV
-            TXTB7.Text = IESC
-            TXTB8.Text = ICALC
-            TXTB10.Text = ITAB
-            TXTDESCR.Text = DESCR
-            LINHA2 = LineInput(2)
-            STRX = LINHA2.Split(New Char() {" "c}, StringSplitOptions.RemoveEmptyEntries)
-            XLPP = STRX(0)
-            XBOCA = STRX(1)
-            XPONTA = STRX(2)
-            XCALADO = STRX(3)
-            XDENS = STRX(4)
-            TXTLPP.Text = XLPP
-            TXTBOCA.Text = XBOCA
-            TXTPONTAL.Text = XPONTA
-            TXTCALADO.Text = XCALADO
-            TXTDENS.Text = XDENS
-            LINHA3 = LineInput(2)
-            STRX = LINHA3.Split(New Char() {" "c}, StringSplitOptions.RemoveEmptyEntries)
-            XDESLI = STRX(0)
-            XDESLF = STRX(1)
-            XPASSOT = STRX(2)
-            XPASSOD = STRX(3)
-            TXTDESLI.Text = XDESLI
-            TXTDESLF.Text = XDESLF
-            TXTPASSOT.Text = XPASSOT
-            TXTPASSOD.Text = XPASSOD
-            LINHA = LineInput(2)
-            STRX = LINHA.Split(New Char() {" "c}, StringSplitOptions.RemoveEmptyEntries)
-            XNB = STRX(0)
-            XNL = STRX(1)
-            XNLC = STRX(2)
-            XNA = STRX(3)
-            TXTNB.Text = XNB
-            TXTNL.Text = XNL
-            TXTNLC.Text = XNLC
-            TXTNA.Text = XNA
-            DGVX.Rows.Clear()
-            LINHA = LineInput(2)
-            STRX = LINHA.Split(New Char() {" "c}, StringSplitOptions.RemoveEmptyEntries)
-            DGVX.Rows.Add()
-            For I As Integer = 1 To CInt(XNB)
-                XXX(I) = STRX(I - 1)
-                DGVX.Rows(0).Cells(I - 1).Value = XXX(I)
-            Next
-            DGVZ.Rows.Clear()
-            LINHA = LineInput(2)
-            STRX = LINHA.Split(New Char() {" "c}, StringSplitOptions.RemoveEmptyEntries)
-            DGVZ.Rows.Add()
-            For I As Integer = 1 To CInt(XNL)
-                XZ(I) = STRX(I - 1)
-                DGVZ.Rows(0).Cells(I - 1).Value = XZ(I)
-            Next
-            DGVZC.Rows.Clear()
-            LINHA = LineInput(2)
-            STRX = LINHA.Split(New Char() {" "c}, StringSplitOptions.RemoveEmptyEntries)
-            DGVZC.Rows.Add()
-            For I As Integer = 1 To CInt(XNLC)
-                XZC(I) = STRX(I - 1)
-                DGVZC.Rows(0).Cells(I - 1).Value = XZC(I)
-            Next
-            DGVANG.Rows.Clear()
-            LINHA = LineInput(2)
-            STRX = LINHA.Split(New Char() {" "c}, StringSplitOptions.RemoveEmptyEntries)
-            DGVANG.Rows.Add()
-            For I As Integer = 1 To CInt(XNA)
-                XANG(I) = STRX(I - 1)
-                DGVANG.Rows(0).Cells(I - 1).Value = XANG(I)
-            Next
-            '---------------------------------------------------------
-            KK = 0
-            DGVBAL.Rows.Clear()
-            For M As Integer = 1 To CInt(XNB)
+            Try
+                ' The import switches to TAB3, while loading DADOS.CRZ selects TAB1.
+                TAB.SelectedTab = TAB3
                 LINHA1 = LineInput(2)
-                STRX1 = LINHA1.Split(New Char() {" "c}, StringSplitOptions.RemoveEmptyEntries)
-                NPLD = STRX1(0)
-                IGB = STRX1(1)
+                ISAIDA = Mid(LINHA1, 1, 1)
+                IARQ = Mid(LINHA1, 2, 1)
+                ILMB = Mid(LINHA1, 3, 1)
+                ILING = Mid(LINHA1, 4, 1)
+                IRELS = Mid(LINHA1, 5, 1)
+                ICORRV = Mid(LINHA1, 6, 1)
+                IESC = Mid(LINHA1, 7, 1)
+                ICALC = Mid(LINHA1, 8, 1)
+                ITAB = Mid(LINHA1, 10, 1)
+                DESCR = Mid(LINHA1, 11, 70)
+                TXTB1.Text = ISAIDA
+                TXTB2.Text = IARQ
+                TXTB3.Text = ILMB
+                TXTB4.Text = ILING
+                TXTB5.Text = IRELS
+                TXTB6.Text = ICORRV
+                TXTB7.Text = IESC
+                TXTB8.Text = ICALC
+                TXTB10.Text = ITAB
+                TXTDESCR.Text = DESCR
                 LINHA2 = LineInput(2)
-                STRX2 = LINHA2.Split(New Char() {" "c}, StringSplitOptions.RemoveEmptyEntries)
-                DGVBAL.Rows.Add()
-                ' The Z row gets the section number M in column 0.
-                DGVBAL.Rows(KK).Cells(0).Value = M
-                DGVBAL.Rows(KK).Cells(2).Value = IGB
-                DGVBAL.Rows(KK).Cells(3).Value = NPLD
-                DGVBAL.Rows(KK).Cells(4).Value = "Z"
-                For J As Integer = 1 To CInt(NPLD)
-                    BALZ(M, J) = STRX1(J + 1)
-                    DGVBAL.Rows(KK).Cells(J + 4).Value = BALZ(M, J)
+                STRX = LINHA2.Split(New Char() {" "c}, StringSplitOptions.RemoveEmptyEntries)
+                XLPP = STRX(0)
+                XBOCA = STRX(1)
+                XPONTA = STRX(2)
+                XCALADO = STRX(3)
+                XDENS = STRX(4)
+                TXTLPP.Text = XLPP
+                TXTBOCA.Text = XBOCA
+                TXTPONTAL.Text = XPONTA
+                TXTCALADO.Text = XCALADO
+                TXTDENS.Text = XDENS
+                LINHA3 = LineInput(2)
+                STRX = LINHA3.Split(New Char() {" "c}, StringSplitOptions.RemoveEmptyEntries)
+                XDESLI = STRX(0)
+                XDESLF = STRX(1)
+                XPASSOT = STRX(2)
+                XPASSOD = STRX(3)
+                TXTDESLI.Text = XDESLI
+                TXTDESLF.Text = XDESLF
+                TXTPASSOT.Text = XPASSOT
+                TXTPASSOD.Text = XPASSOD
+                LINHA = LineInput(2)
+                STRX = LINHA.Split(New Char() {" "c}, StringSplitOptions.RemoveEmptyEntries)
+                XNB = STRX(0)
+                XNL = STRX(1)
+                XNLC = STRX(2)
+                XNA = STRX(3)
+                TXTNB.Text = XNB
+                TXTNL.Text = XNL
+                TXTNLC.Text = XNLC
+                TXTNA.Text = XNA
+                DGVX.Rows.Clear()
+                LINHA = LineInput(2)
+                STRX = LINHA.Split(New Char() {" "c}, StringSplitOptions.RemoveEmptyEntries)
+                DGVX.Rows.Add()
+                For I As Integer = 1 To CInt(XNB)
+                    XXX(I) = STRX(I - 1)
+                    DGVX.Rows(0).Cells(I - 1).Value = XXX(I)
                 Next
-                KK = KK + 1
-                DGVBAL.Rows.Add()
-                DGVBAL.Rows(KK).Cells(0).Value = IB
-                DGVBAL.Rows(KK).Cells(2).Value = IGB
-                DGVBAL.Rows(KK).Cells(3).Value = NPLD
-                DGVBAL.Rows(KK).Cells(4).Value = "Y"
-                For J As Integer = 1 To CInt(NPLD)
-                    BALY(M, J) = STRX2(J - 1)
-                    DGVBAL.Rows(KK).Cells(J + 4).Value = BALY(M, J)
+                DGVZ.Rows.Clear()
+                LINHA = LineInput(2)
+                STRX = LINHA.Split(New Char() {" "c}, StringSplitOptions.RemoveEmptyEntries)
+                DGVZ.Rows.Add()
+                For I As Integer = 1 To CInt(XNL)
+                    XZ(I) = STRX(I - 1)
+                    DGVZ.Rows(0).Cells(I - 1).Value = XZ(I)
                 Next
-                KK = KK + 1
-            Next
-            DGVSUPC.Rows.Clear()
-            LINHA = LineInput(2)
-            STRX = LINHA.Split(New Char() {" "c}, StringSplitOptions.RemoveEmptyEntries)
-            DGVSUPC.Rows.Add()
-            For I As Integer = 1 To CInt(XNB)
-                XSUPC(I) = STRX(I - 1)
-                DGVSUPC.Rows(0).Cells(I - 1).Value = XSUPC(I)
-            Next
-            LINHA = LineInput(2)
-            STRX = LINHA.Split(New Char() {" "c}, StringSplitOptions.RemoveEmptyEntries)
-            YCOOR1 = STRX(0)
-            ZCOOR1 = STRX(1)
-            TXTYCOOR1.Text = YCOOR1
-            TXTZCOOR1.Text = ZCOOR1
-            LINHA = LineInput(2)
-            STRX = LINHA.Split(New Char() {" "c}, StringSplitOptions.RemoveEmptyEntries)
-            YCOOR2 = STRX(0)
-            ZCOOR2 = STRX(1)
-            TXTYCOOR2.Text = YCOOR2
-            TXTZCOOR2.Text = ZCOOR2
-            FileClose(2)
+                DGVZC.Rows.Clear()
+                LINHA = LineInput(2)
+                STRX = LINHA.Split(New Char() {" "c}, StringSplitOptions.RemoveEmptyEntries)
+                DGVZC.Rows.Add()
+                For I As Integer = 1 To CInt(XNLC)
+                    XZC(I) = STRX(I - 1)
+                    DGVZC.Rows(0).Cells(I - 1).Value = XZC(I)
+                Next
+                DGVANG.Rows.Clear()
+                LINHA = LineInput(2)
+                STRX = LINHA.Split(New Char() {" "c}, StringSplitOptions.RemoveEmptyEntries)
+                DGVANG.Rows.Add()
+                For I As Integer = 1 To CInt(XNA)
+                    XANG(I) = STRX(I - 1)
+                    DGVANG.Rows(0).Cells(I - 1).Value = XANG(I)
+                Next
+                '---------------------------------------------------------
+                KK = 0
+                DGVBAL.Rows.Clear()
+                For M As Integer = 1 To CInt(XNB)
+                    LINHA1 = LineInput(2)
+                    STRX1 = LINHA1.Split(New Char() {" "c}, StringSplitOptions.RemoveEmptyEntries)
+                    NPLD = STRX1(0)
+                    IGB = STRX1(1)
+                    LINHA2 = LineInput(2)
+                    STRX2 = LINHA2.Split(New Char() {" "c}, StringSplitOptions.RemoveEmptyEntries)
+                    DGVBAL.Rows.Add()
+                    ' The Z row gets the section number M in column 0.
+                    DGVBAL.Rows(KK).Cells(0).Value = M
+                    DGVBAL.Rows(KK).Cells(2).Value = IGB
+                    DGVBAL.Rows(KK).Cells(3).Value = NPLD
+                    DGVBAL.Rows(KK).Cells(4).Value = "Z"
+                    For J As Integer = 1 To CInt(NPLD)
+                        BALZ(M, J) = STRX1(J + 1)
+                        DGVBAL.Rows(KK).Cells(J + 4).Value = BALZ(M, J)
+                    Next
+                    KK = KK + 1
+                    DGVBAL.Rows.Add()
+                    DGVBAL.Rows(KK).Cells(0).Value = IB
+                    DGVBAL.Rows(KK).Cells(2).Value = IGB
+                    DGVBAL.Rows(KK).Cells(3).Value = NPLD
+                    DGVBAL.Rows(KK).Cells(4).Value = "Y"
+                    For J As Integer = 1 To CInt(NPLD)
+                        BALY(M, J) = STRX2(J - 1)
+                        DGVBAL.Rows(KK).Cells(J + 4).Value = BALY(M, J)
+                    Next
+                    KK = KK + 1
+                Next
+                DGVSUPC.Rows.Clear()
+                LINHA = LineInput(2)
+                STRX = LINHA.Split(New Char() {" "c}, StringSplitOptions.RemoveEmptyEntries)
+                DGVSUPC.Rows.Add()
+                For I As Integer = 1 To CInt(XNB)
+                    XSUPC(I) = STRX(I - 1)
+                    DGVSUPC.Rows(0).Cells(I - 1).Value = XSUPC(I)
+                Next
+                LINHA = LineInput(2)
+                STRX = LINHA.Split(New Char() {" "c}, StringSplitOptions.RemoveEmptyEntries)
+                YCOOR1 = STRX(0)
+                ZCOOR1 = STRX(1)
+                TXTYCOOR1.Text = YCOOR1
+                TXTZCOOR1.Text = ZCOOR1
+                LINHA = LineInput(2)
+                STRX = LINHA.Split(New Char() {" "c}, StringSplitOptions.RemoveEmptyEntries)
+                YCOOR2 = STRX(0)
+                ZCOOR2 = STRX(1)
+                TXTYCOOR2.Text = YCOOR2
+                TXTZCOOR2.Text = ZCOOR2
+            Finally
+                FileClose(2)
+            End Try
             MsgBox("ARQUIVO IMPORTADO COM SUCESSO!")
         Else
             MsgBox("ARQUIVO NÃO ENCONTRADO!")

@@ -8,218 +8,221 @@ Partial Public Class FRMEST
         If IO.File.Exists(ARQEST) Then
 
             FileOpen(1, ARQEST, OpenMode.Input)
+            Try
 
-            LINHA1 = LineInput(1)
-            ' The first eight columns are converted to Integer, so they must be digits. Columns 9
-            ' and 10 are skipped, and the comment text starts at column 11.
-            ISAIDA = Mid(LINHA1, 1, 1)
-            ICF = Mid(LINHA1, 2, 1)
-            IDF = Mid(LINHA1, 3, 1)
-            ILING = Mid(LINHA1, 4, 1)
-            IRELAT = Mid(LINHA1, 5, 1)
-            IREFL = Mid(LINHA1, 6, 1)
-            NLIN = Mid(LINHA1, 7, 2)
-            CCC = Mid(LINHA1, 11, 70)
+                LINHA1 = LineInput(1)
+                ' The first eight columns are converted to Integer, so they must be digits. Columns 9
+                ' and 10 are skipped, and the comment text starts at column 11.
+                ISAIDA = Mid(LINHA1, 1, 1)
+                ICF = Mid(LINHA1, 2, 1)
+                IDF = Mid(LINHA1, 3, 1)
+                ILING = Mid(LINHA1, 4, 1)
+                IRELAT = Mid(LINHA1, 5, 1)
+                IREFL = Mid(LINHA1, 6, 1)
+                NLIN = Mid(LINHA1, 7, 2)
+                CCC = Mid(LINHA1, 11, 70)
 
-            TXTB1.Text = ISAIDA
-            TXTB2.Text = ICF
-            TXTB3.Text = IDF
-            TXTB4.Text = ILING
-            TXTB5.Text = IRELAT
-            TXTB6.Text = IREFL
-            TXTB7.Text = NLIN
-            TXTCCC.Text = CCC
+                TXTB1.Text = ISAIDA
+                TXTB2.Text = ICF
+                TXTB3.Text = IDF
+                TXTB4.Text = ILING
+                TXTB5.Text = IRELAT
+                TXTB6.Text = IREFL
+                TXTB7.Text = NLIN
+                TXTCCC.Text = CCC
 
-            LINHA2 = LineInput(1)
-            XLPP = Trim(Mid(LINHA2, 1, 8))
-            XBOCA = Trim(Mid(LINHA2, 9, 8))
-            XPONTA = Trim(Mid(LINHA2, 17, 8))
-            XCALADO = Trim(Mid(LINHA2, 25, 8))
-            XPALAGX = Trim(Mid(LINHA2, 33, 8))
-            XPALAGY = Trim(Mid(LINHA2, 41, 8))
-            XPALAGZ = Trim(Mid(LINHA2, 49, 8))
-            TXTLPP.Text = XLPP
-            TXTBOCA.Text = XBOCA
-            TXTPONTAL.Text = XPONTA
-            ' A zero draft is shown as blank, so an unset draft and 0.000 look the same in the
-            ' form.
-            If XCALADO = "" Or XCALADO = "0.000" Then
-                TXTCALADO.Text = ""
-            Else
-                TXTCALADO.Text = XCALADO
-            End If
-            TXTPALAGX.Text = XPALAGX
-            TXTPALAGY.Text = XPALAGY
-            TXTPALAGZ.Text = XPALAGZ
-
-            LINHA = LineInput(1)
-            ' The row count is read from the first two columns. Val turns a blank count into 0,
-            ' which leaves the table empty.
-            NPHID = Val(Mid(LINHA, 1, 2))
-            DGVHID.Rows.Clear()
-            For K = 1 To NPHID
-                LINHA = LineInput(1)
-                HID(1, K) = Trim(Mid(LINHA, 1, 8))
-                HID(2, K) = Trim(Mid(LINHA, 9, 8))
-                HID(3, K) = Trim(Mid(LINHA, 17, 8))
-                HID(4, K) = Trim(Mid(LINHA, 25, 8))
-                HID(5, K) = Trim(Mid(LINHA, 33, 8))
-                HID(6, K) = Trim(Mid(LINHA, 41, 8))
-                DGVHID.Rows.Add(HID(1, K), HID(2, K), HID(3, K), HID(4, K), HID(5, K), HID(6, K))
-            Next
-
-            LINHA = LineInput(1)
-            NAKN = Val(Mid(LINHA, 1, 2))
-            NDKN = Val(Mid(LINHA, 4, 2))
-
-            LINHA = LineInput(1)
-            DGVCRZ.Rows.Clear()
-            For K = 1 To NAKN
-                ' Fields are 8 columns wide, and field K starts at column K*8-7. For example, K=3
-                ' starts at column 17.
-                ANGKN(K) = Trim(Mid(LINHA, K * 8 - 7, 8))
-                DGVCRZ.Columns(K).HeaderCell.Value = ANGKN(K)
-            Next
-            ' Grid columns 1 to 12 hold up to 12 heel angles, so unused headers are blanked.
-            ' Column 0 holds displacement, and columns 13 and 14 hold the two angle limits.
-            If NAKN < 12 Then
-                For K = NAKN + 1 To 12
-                    DGVCRZ.Columns(K).HeaderCell.Value = ""
-                Next
-            End If
-
-            LINHA = LineInput(1)
-            For K = 1 To Val(NDKN)
-                DESLKN(K) = Trim(Mid(LINHA, K * 8 - 7, 8))
-            Next
-            For K = 1 To NDKN
-                DGVCRZ.Rows.Add()
-                DGVCRZ.Rows(K - 1).Cells(0).Value = DESLKN(K)
-
-                LINHA = LineInput(1)
-                For J = 1 To NAKN
-                    KN(K, J) = Trim(Mid(LINHA, J * 8 - 7, 8))
-                    DGVCRZ.Rows(K - 1).Cells(J).Value = KN(K, J)
-                Next
-            Next
-
-            LINHA = LineInput(1)
-            For K = 1 To NDKN
-                TETADE(K) = Trim(Mid(LINHA, K * 8 - 7, 8))
-                If Val(TETADE(K)) = 0 Then
-                    TETADE(K) = "30"
-                End If
-                DGVCRZ.Rows(K - 1).Cells(13).Value = TETADE(K)
-            Next
-
-            LINHA = LineInput(1)
-            For K = 1 To NDKN
-                TETAF(K) = Trim(Mid(LINHA, K * 8 - 7, 8))
-                If Val(TETAF(K)) = 0 Then
-                    TETAF(K) = "90"
-                End If
-                DGVCRZ.Rows(K - 1).Cells(14).Value = TETAF(K)
-            Next
-
-            ' These two lines are kept as read and are not shown on the form.
-            LINHAX(1) = LineInput(1)
-            LINHAX(2) = LineInput(1)
-
-            LINHA = LineInput(1)
-            XPESO = Trim(Mid(LINHA, 1, 8))
-            XLCG = Trim(Mid(LINHA, 9, 8))
-            XVCG = Trim(Mid(LINHA, 17, 8))
-            XDESL = Trim(Mid(LINHA, 25, 8))
-            TXTPESO.Text = XPESO
-            TXTLCG.Text = XLCG
-            TXTVCG.Text = XVCG
-            TXTDESL.Text = XDESL
-
-            LINHA = LineInput(1)
-            ' The criterion code is three characters. A blank sub-option defaults to "0".
-            XCRIT = Mid(LINHA, 1, 3)
-            XCRITA = Mid(LINHA, 4, 1)
-            If Trim(XCRITA) = "" Then
-                XCRITA = "0"
-            End If
-
-            ' The two extra fields and their labels are shown only for criterion 150.
-            If XCRIT = "150" Then
-                TXTBPULL.Visible = True
-                TXTBGATO.Visible = True
-                LBLBPULL.Visible = True
-                LBLBGATO.Visible = True
-            Else
-                TXTBPULL.Visible = False
-                TXTBGATO.Visible = False
-                LBLBPULL.Visible = False
-                LBLBGATO.Visible = False
-            End If
-
-            LINHA = LineInput(1)
-            VSER = Trim(Mid(LINHA, 1, 8))
-            TXTVSER.Text = VSER
-            BPULL = Trim(Mid(LINHA, 9, 8))
-            TXTBPULL.Text = BPULL
-            BGATO = Trim(Mid(LINHA, 17, 8))
-            TXTBGATO.Text = BGATO
-
-            LINHA = LineInput(1)
-            NPLDA = Val(Mid(LINHA, 1, 2))
-            ' There are always three lines, each with NPLDA untrimmed 8-column fields. In the
-            ' grid, field J of each line becomes column K of row J.
-            For K = 1 To 3
-                LINHA = LineInput(1)
-                For J = 1 To NPLDA
-                    PLDA(K, J) = Mid(LINHA, J * 8 - 7, 8)
-                Next
-            Next
-            DGVLDA.Rows.Clear()
-            For J = 1 To NPLDA
-                DGVLDA.Rows.Add(PLDA(1, J), PLDA(2, J), PLDA(3, J))
-            Next
-
-            LINHA = LineInput(1)
-            NPEXP = Val(Mid(LINHA, 1, 2))
-            For K = 1 To 3
-                LINHA = LineInput(1)
-                For J = 1 To NPEXP
-                    PEXP(K, J) = Mid(LINHA, J * 8 - 7, 8)
-                Next
-            Next
-            DGVEXP.Rows.Clear()
-            For J = 1 To NPEXP
-                DGVEXP.Rows.Add(PEXP(1, J), PEXP(2, J), PEXP(3, J))
-            Next
-
-            EE = 1
-            LL = 0
-            LINHA = LineInput(1)
-            ' A line starting with "9" closes a loading condition, and the line after it belongs
-            ' to that same condition. Every earlier line since the last close goes into the open
-            ' condition in file order.
-            Do While Not EOF(1)
-                If Mid(LINHA, 1, 1) = "9" Then
-                    LL = LL + 1
-                    LINHACOND(EE, LL) = LINHA
-                    LINHA = LineInput(1)
-                    LL = LL + 1
-                    LINHACOND(EE, LL) = LINHA
-                    NLCOND(EE) = LL
-                    LL = 0
-                    EE = EE + 1
+                LINHA2 = LineInput(1)
+                XLPP = Trim(Mid(LINHA2, 1, 8))
+                XBOCA = Trim(Mid(LINHA2, 9, 8))
+                XPONTA = Trim(Mid(LINHA2, 17, 8))
+                XCALADO = Trim(Mid(LINHA2, 25, 8))
+                XPALAGX = Trim(Mid(LINHA2, 33, 8))
+                XPALAGY = Trim(Mid(LINHA2, 41, 8))
+                XPALAGZ = Trim(Mid(LINHA2, 49, 8))
+                TXTLPP.Text = XLPP
+                TXTBOCA.Text = XBOCA
+                TXTPONTAL.Text = XPONTA
+                ' A zero draft is shown as blank, so an unset draft and 0.000 look the same in the
+                ' form.
+                If XCALADO = "" Or XCALADO = "0.000" Then
+                    TXTCALADO.Text = ""
                 Else
-                    LL = LL + 1
-                    LINHACOND(EE, LL) = LINHA
+                    TXTCALADO.Text = XCALADO
                 End If
-                If Not EOF(1) Then
+                TXTPALAGX.Text = XPALAGX
+                TXTPALAGY.Text = XPALAGY
+                TXTPALAGZ.Text = XPALAGZ
+
+                LINHA = LineInput(1)
+                ' The row count is read from the first two columns. Val turns a blank count into 0,
+                ' which leaves the table empty.
+                NPHID = Val(Mid(LINHA, 1, 2))
+                DGVHID.Rows.Clear()
+                For K = 1 To NPHID
                     LINHA = LineInput(1)
+                    HID(1, K) = Trim(Mid(LINHA, 1, 8))
+                    HID(2, K) = Trim(Mid(LINHA, 9, 8))
+                    HID(3, K) = Trim(Mid(LINHA, 17, 8))
+                    HID(4, K) = Trim(Mid(LINHA, 25, 8))
+                    HID(5, K) = Trim(Mid(LINHA, 33, 8))
+                    HID(6, K) = Trim(Mid(LINHA, 41, 8))
+                    DGVHID.Rows.Add(HID(1, K), HID(2, K), HID(3, K), HID(4, K), HID(5, K), HID(6, K))
+                Next
+
+                LINHA = LineInput(1)
+                NAKN = Val(Mid(LINHA, 1, 2))
+                NDKN = Val(Mid(LINHA, 4, 2))
+
+                LINHA = LineInput(1)
+                DGVCRZ.Rows.Clear()
+                For K = 1 To NAKN
+                    ' Fields are 8 columns wide, and field K starts at column K*8-7. For example, K=3
+                    ' starts at column 17.
+                    ANGKN(K) = Trim(Mid(LINHA, K * 8 - 7, 8))
+                    DGVCRZ.Columns(K).HeaderCell.Value = ANGKN(K)
+                Next
+                ' Grid columns 1 to 12 hold up to 12 heel angles, so unused headers are blanked.
+                ' Column 0 holds displacement, and columns 13 and 14 hold the two angle limits.
+                If NAKN < 12 Then
+                    For K = NAKN + 1 To 12
+                        DGVCRZ.Columns(K).HeaderCell.Value = ""
+                    Next
                 End If
-            Loop
-            NCOND = EE - 1
-            ' NCOND counts only closed conditions. Lines after the last "9" pair are not included
-            ' in it.
-            FileClose(1)
+
+                LINHA = LineInput(1)
+                For K = 1 To Val(NDKN)
+                    DESLKN(K) = Trim(Mid(LINHA, K * 8 - 7, 8))
+                Next
+                For K = 1 To NDKN
+                    DGVCRZ.Rows.Add()
+                    DGVCRZ.Rows(K - 1).Cells(0).Value = DESLKN(K)
+
+                    LINHA = LineInput(1)
+                    For J = 1 To NAKN
+                        KN(K, J) = Trim(Mid(LINHA, J * 8 - 7, 8))
+                        DGVCRZ.Rows(K - 1).Cells(J).Value = KN(K, J)
+                    Next
+                Next
+
+                LINHA = LineInput(1)
+                For K = 1 To NDKN
+                    TETADE(K) = Trim(Mid(LINHA, K * 8 - 7, 8))
+                    If Val(TETADE(K)) = 0 Then
+                        TETADE(K) = "30"
+                    End If
+                    DGVCRZ.Rows(K - 1).Cells(13).Value = TETADE(K)
+                Next
+
+                LINHA = LineInput(1)
+                For K = 1 To NDKN
+                    TETAF(K) = Trim(Mid(LINHA, K * 8 - 7, 8))
+                    If Val(TETAF(K)) = 0 Then
+                        TETAF(K) = "90"
+                    End If
+                    DGVCRZ.Rows(K - 1).Cells(14).Value = TETAF(K)
+                Next
+
+                ' These two lines are kept as read and are not shown on the form.
+                LINHAX(1) = LineInput(1)
+                LINHAX(2) = LineInput(1)
+
+                LINHA = LineInput(1)
+                XPESO = Trim(Mid(LINHA, 1, 8))
+                XLCG = Trim(Mid(LINHA, 9, 8))
+                XVCG = Trim(Mid(LINHA, 17, 8))
+                XDESL = Trim(Mid(LINHA, 25, 8))
+                TXTPESO.Text = XPESO
+                TXTLCG.Text = XLCG
+                TXTVCG.Text = XVCG
+                TXTDESL.Text = XDESL
+
+                LINHA = LineInput(1)
+                ' The criterion code is three characters. A blank sub-option defaults to "0".
+                XCRIT = Mid(LINHA, 1, 3)
+                XCRITA = Mid(LINHA, 4, 1)
+                If Trim(XCRITA) = "" Then
+                    XCRITA = "0"
+                End If
+
+                ' The two extra fields and their labels are shown only for criterion 150.
+                If XCRIT = "150" Then
+                    TXTBPULL.Visible = True
+                    TXTBGATO.Visible = True
+                    LBLBPULL.Visible = True
+                    LBLBGATO.Visible = True
+                Else
+                    TXTBPULL.Visible = False
+                    TXTBGATO.Visible = False
+                    LBLBPULL.Visible = False
+                    LBLBGATO.Visible = False
+                End If
+
+                LINHA = LineInput(1)
+                VSER = Trim(Mid(LINHA, 1, 8))
+                TXTVSER.Text = VSER
+                BPULL = Trim(Mid(LINHA, 9, 8))
+                TXTBPULL.Text = BPULL
+                BGATO = Trim(Mid(LINHA, 17, 8))
+                TXTBGATO.Text = BGATO
+
+                LINHA = LineInput(1)
+                NPLDA = Val(Mid(LINHA, 1, 2))
+                ' There are always three lines, each with NPLDA untrimmed 8-column fields. In the
+                ' grid, field J of each line becomes column K of row J.
+                For K = 1 To 3
+                    LINHA = LineInput(1)
+                    For J = 1 To NPLDA
+                        PLDA(K, J) = Mid(LINHA, J * 8 - 7, 8)
+                    Next
+                Next
+                DGVLDA.Rows.Clear()
+                For J = 1 To NPLDA
+                    DGVLDA.Rows.Add(PLDA(1, J), PLDA(2, J), PLDA(3, J))
+                Next
+
+                LINHA = LineInput(1)
+                NPEXP = Val(Mid(LINHA, 1, 2))
+                For K = 1 To 3
+                    LINHA = LineInput(1)
+                    For J = 1 To NPEXP
+                        PEXP(K, J) = Mid(LINHA, J * 8 - 7, 8)
+                    Next
+                Next
+                DGVEXP.Rows.Clear()
+                For J = 1 To NPEXP
+                    DGVEXP.Rows.Add(PEXP(1, J), PEXP(2, J), PEXP(3, J))
+                Next
+
+                EE = 1
+                LL = 0
+                LINHA = LineInput(1)
+                ' A line starting with "9" closes a loading condition, and the line after it belongs
+                ' to that same condition. Every earlier line since the last close goes into the open
+                ' condition in file order.
+                Do While Not EOF(1)
+                    If Mid(LINHA, 1, 1) = "9" Then
+                        LL = LL + 1
+                        LINHACOND(EE, LL) = LINHA
+                        LINHA = LineInput(1)
+                        LL = LL + 1
+                        LINHACOND(EE, LL) = LINHA
+                        NLCOND(EE) = LL
+                        LL = 0
+                        EE = EE + 1
+                    Else
+                        LL = LL + 1
+                        LINHACOND(EE, LL) = LINHA
+                    End If
+                    If Not EOF(1) Then
+                        LINHA = LineInput(1)
+                    End If
+                Loop
+                NCOND = EE - 1
+                ' NCOND counts only closed conditions. Lines after the last "9" pair are not included
+                ' in it.
+            Finally
+                FileClose(1)
+            End Try
 
             ' After loading, the form shows the first condition.
             NCONDX = 1
@@ -391,28 +394,31 @@ Partial Public Class FRMEST
         ARQSUP = VSXPROJ & "\DADOS.SUP"
         If IO.File.Exists(ARQSUP) Then
             FileOpen(5, ARQSUP, OpenMode.Input)
+            Try
 
-            LINHA = LineInput(5)
-            ' Val turns a blank or non-numeric count into 0, which gives an empty table.
-            NSUP = Val(LINHA)
-            DGVSUP.Rows.Clear()
-            For K = 0 To NSUP - 1
                 LINHA = LineInput(5)
-                SUP(0, K) = Trim(Mid(LINHA, 1, 20))
-                SUP(1, K) = Trim(Mid(LINHA, 21, 10))
-                SUP(2, K) = Trim(Mid(LINHA, 31, 10))
-                SUP(3, K) = Trim(Mid(LINHA, 41, 10))
-                SUP(4, K) = Trim(Mid(LINHA, 51, 10))
-                SUP(5, K) = Trim(Mid(LINHA, 61, 10))
-                SUP(6, K) = Trim(Mid(LINHA, 71, 10))
-                SUP(7, K) = Trim(Mid(LINHA, 81, 10))
-                SUP(8, K) = Trim(Mid(LINHA, 91, 10))
-                SUP(9, K) = Trim(Mid(LINHA, 101, 10))
-                SUP(10, K) = Trim(Mid(LINHA, 111, 10))
-                DGVSUP.Rows.Add(SUP(0, K), SUP(1, K), SUP(2, K), SUP(3, K), SUP(4, K), SUP(5, K), SUP(6, K), SUP(7, K), SUP(8, K), SUP(9, K), SUP(10, K))
-            Next
+                ' Val turns a blank or non-numeric count into 0, which gives an empty table.
+                NSUP = Val(LINHA)
+                DGVSUP.Rows.Clear()
+                For K = 0 To NSUP - 1
+                    LINHA = LineInput(5)
+                    SUP(0, K) = Trim(Mid(LINHA, 1, 20))
+                    SUP(1, K) = Trim(Mid(LINHA, 21, 10))
+                    SUP(2, K) = Trim(Mid(LINHA, 31, 10))
+                    SUP(3, K) = Trim(Mid(LINHA, 41, 10))
+                    SUP(4, K) = Trim(Mid(LINHA, 51, 10))
+                    SUP(5, K) = Trim(Mid(LINHA, 61, 10))
+                    SUP(6, K) = Trim(Mid(LINHA, 71, 10))
+                    SUP(7, K) = Trim(Mid(LINHA, 81, 10))
+                    SUP(8, K) = Trim(Mid(LINHA, 91, 10))
+                    SUP(9, K) = Trim(Mid(LINHA, 101, 10))
+                    SUP(10, K) = Trim(Mid(LINHA, 111, 10))
+                    DGVSUP.Rows.Add(SUP(0, K), SUP(1, K), SUP(2, K), SUP(3, K), SUP(4, K), SUP(5, K), SUP(6, K), SUP(7, K), SUP(8, K), SUP(9, K), SUP(10, K))
+                Next
 
-            FileClose(5)
+            Finally
+                FileClose(5)
+            End Try
 
         Else
             ' Without DADOS.SUP, the superstructure table is left empty.

@@ -19,288 +19,291 @@ Partial Public Class FRMHID
         If File.Exists(ARQHID) Then
 
             FileOpen(1, ARQHID, OpenMode.Input)
-            TAB.SelectedTab = TAB1
+            Try
+                TAB.SelectedTab = TAB1
 
-            '*****************************************************************************************
-            LINHA1 = LineInput(1)
-            ' TTT is False here, so these echoes of each raw line are not shown. Setting it True
-            ' shows each line as it is read.
-            If TTT = True Then MsgBox(LINHA1, vbOKOnly)
-
-            ' The header line is fixed-column: ten one-character flags in columns 1-10, then up to
-            ' 70 characters of description. A short line yields empty strings for the missing
-            ' columns.
-            ISAIDA = Mid(LINHA1, 1, 1)
-            IARQ = Mid(LINHA1, 2, 1)
-            ILMB = Mid(LINHA1, 3, 1)
-            ILING = Mid(LINHA1, 4, 1)
-            IRELS = Mid(LINHA1, 5, 1)
-            ICORRV = Mid(LINHA1, 6, 1)
-            IRFL = Mid(LINHA1, 7, 1)
-            IVOL = Mid(LINHA1, 8, 1)
-            IDADOS = Mid(LINHA1, 9, 1)
-            ITAB = Mid(LINHA1, 10, 1)
-            DESCR = Mid(LINHA1, 11, 70)
-
-
-            TXTB1.Text = ISAIDA
-            TXTB2.Text = IARQ
-            TXTB3.Text = ILMB
-            TXTB4.Text = ILING
-            TXTB5.Text = IRELS
-            TXTB6.Text = ICORRV
-            TXTB7.Text = IRFL
-            TXTB8.Text = IVOL
-            TXTB9.Text = IDADOS
-            TXTB10.Text = ITAB
-            TXTDESCR.Text = DESCR
-            '*****************************************************************************************
-            LINHA2 = LineInput(1)
-            If TTT = True Then MsgBox(LINHA2, vbOKOnly)
-            ' RemoveEmptyEntries collapses runs of spaces, so fields are taken by position. A line
-            ' with fewer tokens than read throws on the index.
-            STRX = LINHA2.Split(New Char() {" "c}, StringSplitOptions.RemoveEmptyEntries)
-            XLPP = STRX(0)
-            XBOCA = STRX(1)
-            XPONTA = STRX(2)
-            XCALADO = STRX(3)
-
-            TXTLPP.Text = XLPP
-            TXTBOCA.Text = XBOCA
-            TXTPONTAL.Text = XPONTA
-            ' A draft of exactly "0.000" is shown blank, so it reads as not given. Other zero
-            ' spellings such as "0.00" are still shown.
-            If XCALADO = "" Or XCALADO = "0.000" Then
-                TXTCALADO.Text = ""
-            Else
-                TXTCALADO.Text = XCALADO
-            End If
-
-            '*****************************************************************************************
-
-            LINHA3 = LineInput(1)
-            If TTT = True Then MsgBox(LINHA3, vbOKOnly)
-            STRX = LINHA3.Split(New Char() {" "c}, StringSplitOptions.RemoveEmptyEntries)
-            XLOA = STRX(0)
-            XDENS = STRX(1)
-            XESPQ = STRX(2)
-            XESPCH = STRX(3)
-            XDISTPR = STRX(4)
-            XDISTSM = STRX(5)
-            XPASSO = STRX(6)
-
-
-            TXTLOA.Text = XLOA
-            TXTDENS.Text = XDENS
-            TXTESPQ.Text = XESPQ
-            TXTESPCH.Text = XESPCH
-            TXTDISTPR.Text = XDISTPR
-            TXTDISTSM.Text = XDISTSM
-            TXTPASSO.Text = XPASSO
-            '*****************************************************************************************
-
-            LINHA = LineInput(1)
-            If TTT = True Then MsgBox(LINHA, vbOKOnly)
-            STRX = LINHA.Split(New Char() {" "c}, StringSplitOptions.RemoveEmptyEntries)
-            XNB = STRX(0)
-            XNEB = STRX(1)
-            XDISTOR = STRX(2)
-
-            TXTDISTOR.Text = XDISTOR
-
-            KK = 1
-            ' XNEB is a string, converted to a number implicitly. When it is "0", no thickness
-            ' lines are read.
-            For K As Integer = 1 To XNEB
-
-                LINHA = LineInput(1)
-                STRX = LINHA.Split(New Char() {" "c}, StringSplitOptions.RemoveEmptyEntries)
-
-                XESP = STRX(0)
-                XBAL = STRX(1)
-
-                ' Thickness runs: each line gives a thickness and the last section it covers,
-                ' starting after the previous run. For example, "0.010 3" then "0.012 7" gives
-                ' sections 1-3 thickness 0.010 and sections 4-7 thickness 0.012. If XBAL is below
-                ' KK, the inner loop does nothing.
-                For KZ As Integer = KK To CInt(XBAL)
-                    XESPB(KZ) = XESP
-                Next
-
-                KK = CInt(XBAL) + 1
-
-            Next
-
-            '*****************************************************************************************
-
-            LINHA = LineInput(1)
-            STRX = LINHA.Split(New Char() {" "c}, StringSplitOptions.RemoveEmptyEntries)
-            XNL = STRX(0)
-            XNEL = STRX(1)
-            XDISTLB = STRX(2)
-
-            TXTDISTLB.Text = XDISTLB
-
-
-            DGVESPL.Rows.Clear()
-
-            ' The loop counts from 1, but grid rows are 0-based, hence K - 1.
-            For K As Integer = 1 To XNEL
-
-                LINHA = LineInput(1)
-                STRX = LINHA.Split(New Char() {" "c}, StringSplitOptions.RemoveEmptyEntries)
-
-                XESP = STRX(0)
-                XLDA = STRX(1)
-
-                DGVESPL.Rows.Add()
-
-                DGVESPL.Rows(K - 1).Cells(0).Value = XESP
-                DGVESPL.Rows(K - 1).Cells(1).Value = XLDA
-
-
-            Next
-
-
-            '*****************************************************************************************
-
-
-            KK = 0
-            DGVBAL.Rows.Clear()
-            ' Each section takes three lines: an id line, a line with NPLD, IGB and then NPLD Z
-            ' values, and a line with NPLD Y values. It fills two grid rows, Z then Y, so section
-            ' K lands on rows 2K-2 and 2K-1.
-            For K As Integer = 1 To XNB
+                '*****************************************************************************************
                 LINHA1 = LineInput(1)
-                IB = Mid(LINHA1, 1, 2)
-                NB = Mid(LINHA1, 4, 5)
+                ' TTT is False here, so these echoes of each raw line are not shown. Setting it True
+                ' shows each line as it is read.
+                If TTT = True Then MsgBox(LINHA1, vbOKOnly)
 
+                ' The header line is fixed-column: ten one-character flags in columns 1-10, then up to
+                ' 70 characters of description. A short line yields empty strings for the missing
+                ' columns.
+                ISAIDA = Mid(LINHA1, 1, 1)
+                IARQ = Mid(LINHA1, 2, 1)
+                ILMB = Mid(LINHA1, 3, 1)
+                ILING = Mid(LINHA1, 4, 1)
+                IRELS = Mid(LINHA1, 5, 1)
+                ICORRV = Mid(LINHA1, 6, 1)
+                IRFL = Mid(LINHA1, 7, 1)
+                IVOL = Mid(LINHA1, 8, 1)
+                IDADOS = Mid(LINHA1, 9, 1)
+                ITAB = Mid(LINHA1, 10, 1)
+                DESCR = Mid(LINHA1, 11, 70)
+
+
+                TXTB1.Text = ISAIDA
+                TXTB2.Text = IARQ
+                TXTB3.Text = ILMB
+                TXTB4.Text = ILING
+                TXTB5.Text = IRELS
+                TXTB6.Text = ICORRV
+                TXTB7.Text = IRFL
+                TXTB8.Text = IVOL
+                TXTB9.Text = IDADOS
+                TXTB10.Text = ITAB
+                TXTDESCR.Text = DESCR
+                '*****************************************************************************************
                 LINHA2 = LineInput(1)
-                STRX2 = LINHA2.Split(New Char() {" "c}, StringSplitOptions.RemoveEmptyEntries)
-                NPLD = STRX2(0)
-                IGB = STRX2(1)
+                If TTT = True Then MsgBox(LINHA2, vbOKOnly)
+                ' RemoveEmptyEntries collapses runs of spaces, so fields are taken by position. A line
+                ' with fewer tokens than read throws on the index.
+                STRX = LINHA2.Split(New Char() {" "c}, StringSplitOptions.RemoveEmptyEntries)
+                XLPP = STRX(0)
+                XBOCA = STRX(1)
+                XPONTA = STRX(2)
+                XCALADO = STRX(3)
+
+                TXTLPP.Text = XLPP
+                TXTBOCA.Text = XBOCA
+                TXTPONTAL.Text = XPONTA
+                ' A draft of exactly "0.000" is shown blank, so it reads as not given. Other zero
+                ' spellings such as "0.00" are still shown.
+                If XCALADO = "" Or XCALADO = "0.000" Then
+                    TXTCALADO.Text = ""
+                Else
+                    TXTCALADO.Text = XCALADO
+                End If
+
+                '*****************************************************************************************
 
                 LINHA3 = LineInput(1)
+                If TTT = True Then MsgBox(LINHA3, vbOKOnly)
+                STRX = LINHA3.Split(New Char() {" "c}, StringSplitOptions.RemoveEmptyEntries)
+                XLOA = STRX(0)
+                XDENS = STRX(1)
+                XESPQ = STRX(2)
+                XESPCH = STRX(3)
+                XDISTPR = STRX(4)
+                XDISTSM = STRX(5)
+                XPASSO = STRX(6)
+
+
+                TXTLOA.Text = XLOA
+                TXTDENS.Text = XDENS
+                TXTESPQ.Text = XESPQ
+                TXTESPCH.Text = XESPCH
+                TXTDISTPR.Text = XDISTPR
+                TXTDISTSM.Text = XDISTSM
+                TXTPASSO.Text = XPASSO
+                '*****************************************************************************************
+
+                LINHA = LineInput(1)
+                If TTT = True Then MsgBox(LINHA, vbOKOnly)
+                STRX = LINHA.Split(New Char() {" "c}, StringSplitOptions.RemoveEmptyEntries)
+                XNB = STRX(0)
+                XNEB = STRX(1)
+                XDISTOR = STRX(2)
+
+                TXTDISTOR.Text = XDISTOR
+
+                KK = 1
+                ' XNEB is a string, converted to a number implicitly. When it is "0", no thickness
+                ' lines are read.
+                For K As Integer = 1 To XNEB
+
+                    LINHA = LineInput(1)
+                    STRX = LINHA.Split(New Char() {" "c}, StringSplitOptions.RemoveEmptyEntries)
+
+                    XESP = STRX(0)
+                    XBAL = STRX(1)
+
+                    ' Thickness runs: each line gives a thickness and the last section it covers,
+                    ' starting after the previous run. For example, "0.010 3" then "0.012 7" gives
+                    ' sections 1-3 thickness 0.010 and sections 4-7 thickness 0.012. If XBAL is below
+                    ' KK, the inner loop does nothing.
+                    For KZ As Integer = KK To CInt(XBAL)
+                        XESPB(KZ) = XESP
+                    Next
+
+                    KK = CInt(XBAL) + 1
+
+                Next
+
+                '*****************************************************************************************
+
+                LINHA = LineInput(1)
+                STRX = LINHA.Split(New Char() {" "c}, StringSplitOptions.RemoveEmptyEntries)
+                XNL = STRX(0)
+                XNEL = STRX(1)
+                XDISTLB = STRX(2)
+
+                TXTDISTLB.Text = XDISTLB
+
+
+                DGVESPL.Rows.Clear()
+
+                ' The loop counts from 1, but grid rows are 0-based, hence K - 1.
+                For K As Integer = 1 To XNEL
+
+                    LINHA = LineInput(1)
+                    STRX = LINHA.Split(New Char() {" "c}, StringSplitOptions.RemoveEmptyEntries)
+
+                    XESP = STRX(0)
+                    XLDA = STRX(1)
+
+                    DGVESPL.Rows.Add()
+
+                    DGVESPL.Rows(K - 1).Cells(0).Value = XESP
+                    DGVESPL.Rows(K - 1).Cells(1).Value = XLDA
+
+
+                Next
+
+
+                '*****************************************************************************************
+
+
+                KK = 0
+                DGVBAL.Rows.Clear()
+                ' Each section takes three lines: an id line, a line with NPLD, IGB and then NPLD Z
+                ' values, and a line with NPLD Y values. It fills two grid rows, Z then Y, so section
+                ' K lands on rows 2K-2 and 2K-1.
+                For K As Integer = 1 To XNB
+                    LINHA1 = LineInput(1)
+                    IB = Mid(LINHA1, 1, 2)
+                    NB = Mid(LINHA1, 4, 5)
+
+                    LINHA2 = LineInput(1)
+                    STRX2 = LINHA2.Split(New Char() {" "c}, StringSplitOptions.RemoveEmptyEntries)
+                    NPLD = STRX2(0)
+                    IGB = STRX2(1)
+
+                    LINHA3 = LineInput(1)
+                    STRX3 = LINHA3.Split(New Char() {" "c}, StringSplitOptions.RemoveEmptyEntries)
+
+                    DGVBAL.Rows.Add()
+                    DGVBAL.Rows(KK).Cells(0).Value = IB
+                    DGVBAL.Rows(KK).Cells(1).Value = NB
+                    ' XESPB is filled by the thickness runs above, so that block must be read before
+                    ' the sections. A section past the last run keeps whatever XESPB already held.
+                    DGVBAL.Rows(KK).Cells(2).Value = XESPB(K)
+                    DGVBAL.Rows(KK).Cells(3).Value = IGB
+                    DGVBAL.Rows(KK).Cells(4).Value = NPLD
+                    DGVBAL.Rows(KK).Cells(5).Value = "Z"
+                    ' Z values start at token 2 because tokens 0 and 1 are NPLD and IGB, while Y
+                    ' values start at token 0. Values go into column XK+5 after the six fixed columns:
+                    ' with NPLD = 3, tokens 2-4 fill cells 6-8.
+                    For XK As Integer = 1 To CInt(NPLD)
+                        BALZ(K, XK) = STRX2(XK + 1)
+                        DGVBAL.Rows(KK).Cells(XK + 5).Value = BALZ(K, XK)
+                    Next
+                    KK = KK + 1
+
+                    DGVBAL.Rows.Add()
+                    DGVBAL.Rows(KK).Cells(0).Value = IB
+                    DGVBAL.Rows(KK).Cells(5).Value = "Y"
+                    For XK As Integer = 1 To CInt(NPLD)
+                        BALY(K, XK) = STRX3(XK - 1)
+                        DGVBAL.Rows(KK).Cells(XK + 5).Value = BALY(K, XK)
+                    Next
+                    KK = KK + 1
+
+                Next
+
+                '*****************************************************************************************
+
+                DGVCONR.Rows.Clear()
+                ' The first line of the contour block is read and not used. The Z line carries NPCR
+                ' and IGCR before the points, so its values start at token 2, and the X and Y lines
+                ' start at token 0.
+                LINHA = LineInput(1)
+                LINHA1 = LineInput(1)
+                LINHA2 = LineInput(1)
+                LINHA3 = LineInput(1)
+                STRX1 = LINHA1.Split(New Char() {" "c}, StringSplitOptions.RemoveEmptyEntries)
+                STRX2 = LINHA2.Split(New Char() {" "c}, StringSplitOptions.RemoveEmptyEntries)
                 STRX3 = LINHA3.Split(New Char() {" "c}, StringSplitOptions.RemoveEmptyEntries)
 
-                DGVBAL.Rows.Add()
-                DGVBAL.Rows(KK).Cells(0).Value = IB
-                DGVBAL.Rows(KK).Cells(1).Value = NB
-                ' XESPB is filled by the thickness runs above, so that block must be read before
-                ' the sections. A section past the last run keeps whatever XESPB already held.
-                DGVBAL.Rows(KK).Cells(2).Value = XESPB(K)
-                DGVBAL.Rows(KK).Cells(3).Value = IGB
-                DGVBAL.Rows(KK).Cells(4).Value = NPLD
-                DGVBAL.Rows(KK).Cells(5).Value = "Z"
-                ' Z values start at token 2 because tokens 0 and 1 are NPLD and IGB, while Y
-                ' values start at token 0. Values go into column XK+5 after the six fixed columns:
-                ' with NPLD = 3, tokens 2-4 fill cells 6-8.
-                For XK As Integer = 1 To CInt(NPLD)
-                    BALZ(K, XK) = STRX2(XK + 1)
-                    DGVBAL.Rows(KK).Cells(XK + 5).Value = BALZ(K, XK)
+                NPCR = STRX1(0)
+                IGCR = STRX1(1)
+
+                DGVCONR.Rows.Add()
+                DGVCONR.Rows(0).Cells(0).Value = NPCR
+                DGVCONR.Rows(0).Cells(1).Value = IGCR
+                DGVCONR.Rows(0).Cells(2).Value = "Z"
+
+                DGVCONR.Rows.Add()
+                DGVCONR.Rows(1).Cells(2).Value = "X"
+
+                DGVCONR.Rows.Add()
+                DGVCONR.Rows(2).Cells(2).Value = "Y"
+
+                For K As Integer = 1 To CInt(NPCR)
+                    XCRZ(K) = STRX1(K + 1)
+                    DGVCONR.Rows(0).Cells(K + 2).Value = XCRZ(K)
+                    XCRX(K) = STRX2(K - 1)
+                    DGVCONR.Rows(1).Cells(K + 2).Value = XCRX(K)
+                    XCRY(K) = STRX3(K - 1)
+                    DGVCONR.Rows(2).Cells(K + 2).Value = XCRY(K)
                 Next
-                KK = KK + 1
 
-                DGVBAL.Rows.Add()
-                DGVBAL.Rows(KK).Cells(0).Value = IB
-                DGVBAL.Rows(KK).Cells(5).Value = "Y"
-                For XK As Integer = 1 To CInt(NPLD)
-                    BALY(K, XK) = STRX3(XK - 1)
-                    DGVBAL.Rows(KK).Cells(XK + 5).Value = BALY(K, XK)
+                '*****************************************************************************************
+
+                DGVCONV.Rows.Clear()
+                LINHA = LineInput(1)
+                LINHA1 = LineInput(1)
+                LINHA2 = LineInput(1)
+                LINHA3 = LineInput(1)
+                STRX1 = LINHA1.Split(New Char() {" "c}, StringSplitOptions.RemoveEmptyEntries)
+                STRX2 = LINHA2.Split(New Char() {" "c}, StringSplitOptions.RemoveEmptyEntries)
+                STRX3 = LINHA3.Split(New Char() {" "c}, StringSplitOptions.RemoveEmptyEntries)
+
+                NPCV = STRX1(0)
+                IGCV = STRX1(1)
+
+                DGVCONV.Rows.Add()
+                DGVCONV.Rows(0).Cells(0).Value = NPCV
+                DGVCONV.Rows(0).Cells(1).Value = IGCV
+                DGVCONV.Rows(0).Cells(2).Value = "Z"
+
+                DGVCONV.Rows.Add()
+                DGVCONV.Rows(1).Cells(2).Value = "X"
+
+                DGVCONV.Rows.Add()
+                DGVCONV.Rows(2).Cells(2).Value = "Y"
+
+                For K As Integer = 1 To CInt(NPCV)
+                    XCVZ(K) = STRX1(K + 1)
+                    DGVCONV.Rows(0).Cells(K + 2).Value = XCVZ(K)
+                    XCVX(K) = STRX2(K - 1)
+                    DGVCONV.Rows(1).Cells(K + 2).Value = XCVX(K)
+                    XCVY(K) = STRX3(K - 1)
+                    DGVCONV.Rows(2).Cells(K + 2).Value = XCVY(K)
                 Next
-                KK = KK + 1
 
-            Next
-
-            '*****************************************************************************************
-
-            DGVCONR.Rows.Clear()
-            ' The first line of the contour block is read and not used. The Z line carries NPCR
-            ' and IGCR before the points, so its values start at token 2, and the X and Y lines
-            ' start at token 0.
-            LINHA = LineInput(1)
-            LINHA1 = LineInput(1)
-            LINHA2 = LineInput(1)
-            LINHA3 = LineInput(1)
-            STRX1 = LINHA1.Split(New Char() {" "c}, StringSplitOptions.RemoveEmptyEntries)
-            STRX2 = LINHA2.Split(New Char() {" "c}, StringSplitOptions.RemoveEmptyEntries)
-            STRX3 = LINHA3.Split(New Char() {" "c}, StringSplitOptions.RemoveEmptyEntries)
-
-            NPCR = STRX1(0)
-            IGCR = STRX1(1)
-
-            DGVCONR.Rows.Add()
-            DGVCONR.Rows(0).Cells(0).Value = NPCR
-            DGVCONR.Rows(0).Cells(1).Value = IGCR
-            DGVCONR.Rows(0).Cells(2).Value = "Z"
-
-            DGVCONR.Rows.Add()
-            DGVCONR.Rows(1).Cells(2).Value = "X"
-
-            DGVCONR.Rows.Add()
-            DGVCONR.Rows(2).Cells(2).Value = "Y"
-
-            For K As Integer = 1 To CInt(NPCR)
-                XCRZ(K) = STRX1(K + 1)
-                DGVCONR.Rows(0).Cells(K + 2).Value = XCRZ(K)
-                XCRX(K) = STRX2(K - 1)
-                DGVCONR.Rows(1).Cells(K + 2).Value = XCRX(K)
-                XCRY(K) = STRX3(K - 1)
-                DGVCONR.Rows(2).Cells(K + 2).Value = XCRY(K)
-            Next
-
-            '*****************************************************************************************
-
-            DGVCONV.Rows.Clear()
-            LINHA = LineInput(1)
-            LINHA1 = LineInput(1)
-            LINHA2 = LineInput(1)
-            LINHA3 = LineInput(1)
-            STRX1 = LINHA1.Split(New Char() {" "c}, StringSplitOptions.RemoveEmptyEntries)
-            STRX2 = LINHA2.Split(New Char() {" "c}, StringSplitOptions.RemoveEmptyEntries)
-            STRX3 = LINHA3.Split(New Char() {" "c}, StringSplitOptions.RemoveEmptyEntries)
-
-            NPCV = STRX1(0)
-            IGCV = STRX1(1)
-
-            DGVCONV.Rows.Add()
-            DGVCONV.Rows(0).Cells(0).Value = NPCV
-            DGVCONV.Rows(0).Cells(1).Value = IGCV
-            DGVCONV.Rows(0).Cells(2).Value = "Z"
-
-            DGVCONV.Rows.Add()
-            DGVCONV.Rows(1).Cells(2).Value = "X"
-
-            DGVCONV.Rows.Add()
-            DGVCONV.Rows(2).Cells(2).Value = "Y"
-
-            For K As Integer = 1 To CInt(NPCV)
-                XCVZ(K) = STRX1(K + 1)
-                DGVCONV.Rows(0).Cells(K + 2).Value = XCVZ(K)
-                XCVX(K) = STRX2(K - 1)
-                DGVCONV.Rows(1).Cells(K + 2).Value = XCVX(K)
-                XCVY(K) = STRX3(K - 1)
-                DGVCONV.Rows(2).Cells(K + 2).Value = XCVY(K)
-            Next
-
-            '*****************************************************************************************
+                '*****************************************************************************************
 
 
-            DGVCONS.Rows.Clear()
-            ' The first line is read and not used. The second holds one value per section, and XNB
-            ' of them are placed in row 0, so the grid needs at least XNB columns.
-            LINHA = LineInput(1)
-            LINHA = LineInput(1)
-            STRX = LINHA.Split(New Char() {" "c}, StringSplitOptions.RemoveEmptyEntries)
+                DGVCONS.Rows.Clear()
+                ' The first line is read and not used. The second holds one value per section, and XNB
+                ' of them are placed in row 0, so the grid needs at least XNB columns.
+                LINHA = LineInput(1)
+                LINHA = LineInput(1)
+                STRX = LINHA.Split(New Char() {" "c}, StringSplitOptions.RemoveEmptyEntries)
 
-            DGVCONS.Rows.Add()
-            For K As Integer = 1 To XNB
-                XCSZ(K) = STRX(K - 1)
-                DGVCONS.Rows(0).Cells(K - 1).Value = XCSZ(K)
-            Next
+                DGVCONS.Rows.Add()
+                For K As Integer = 1 To XNB
+                    XCSZ(K) = STRX(K - 1)
+                    DGVCONS.Rows(0).Cells(K - 1).Value = XCSZ(K)
+                Next
 
 
-            FileClose(1)
+            Finally
+                FileClose(1)
+            End Try
             MsgBox("ARQUIVO ABERTO COM SUCESSO!")
         Else
             TAB.SelectedTab = TAB1
@@ -499,149 +502,152 @@ Partial Public Class FRMHID
             ' File number 2 keeps this read apart from file number 1 used by the loader. The file
             ' is opened read-only and shared.
             FileOpen(2, ARQBAL, OpenMode.Input, OpenAccess.Read, OpenShare.Shared)
+            Try
 
-            LINHA = LineInput(2)
-            ' The section count comes from the first two characters of the first line.
-            XNB = Mid(LINHA, 1, 2)
+                LINHA = LineInput(2)
+                ' The section count comes from the first two characters of the first line.
+                XNB = Mid(LINHA, 1, 2)
 
-            DGVBAL.Rows.Clear()
-            Dim KK As Integer = 1
-            ' Always reads 30 section blocks of three lines each, however small XNB is, so the
-            ' file must hold all 30 or LineInput fails past the end. Blocks beyond XNB are
-            ' consumed to reach the contour data but are not shown in the grid.
-            Do
+                DGVBAL.Rows.Clear()
+                Dim KK As Integer = 1
+                ' Always reads 30 section blocks of three lines each, however small XNB is, so the
+                ' file must hold all 30 or LineInput fails past the end. Blocks beyond XNB are
+                ' consumed to reach the contour data but are not shown in the grid.
+                Do
 
+                    LINHA1 = LineInput(2)
+                    ' This file is read by fixed columns rather than split on spaces: id in columns
+                    ' 1-2, NB in 4-8, thickness in 9-16, NPLD in 1-2 and IGB in 4-5 of the next line.
+                    IB = Mid(LINHA1, 1, 2)
+                    NB = Mid(LINHA1, 4, 5)
+                    XESPB(KK) = Trim(Mid(LINHA1, 9, 8))
+
+                    LINHA2 = LineInput(2)
+                    NPLD = Mid(LINHA2, 1, 2)
+                    IGB = Mid(LINHA2, 4, 2)
+
+                    LINHA3 = LineInput(2)
+
+                    If KK <= CInt(XNB) Then
+
+                        ' These are the 1-based grid rows for section KK, for example KK = 3 gives
+                        ' rows 5 and 6 (indices 4 and 5). They match only because rows are added two
+                        ' per section in order, starting from a cleared grid.
+                        K1 = KK * 2 - 1
+                        K2 = KK * 2 - 0
+
+                        DGVBAL.Rows.Add()
+                        DGVBAL.Rows(K1 - 1).Cells(0).Value = IB
+                        DGVBAL.Rows(K1 - 1).Cells(1).Value = NB
+                        DGVBAL.Rows(K1 - 1).Cells(2).Value = XESPB(KK)
+                        DGVBAL.Rows(K1 - 1).Cells(3).Value = IGB
+                        DGVBAL.Rows(K1 - 1).Cells(4).Value = NPLD
+                        DGVBAL.Rows(K1 - 1).Cells(5).Value = "Z"
+
+                        DGVBAL.Rows.Add()
+                        DGVBAL.Rows(K2 - 1).Cells(0).Value = IB
+                        DGVBAL.Rows(K2 - 1).Cells(5).Value = "Y"
+
+                        For I As Integer = 1 To CInt(NPLD)
+                            ' Each value is an 8-column field starting at column 8*I+1, so the first
+                            ' value is columns 9-16 and the second is 17-24. The first 8 columns hold
+                            ' NPLD and IGB on this line, and the plane line skips the same 8 columns.
+                            ESPF(KK, I) = Trim(Mid(LINHA2, (I + 1) * 8 - 7, 8)) 'ESPESSURA BORDO
+                            ESPP(KK, I) = Trim(Mid(LINHA3, (I + 1) * 8 - 7, 8)) 'ESPESSURA PLANO
+                            DGVBAL.Rows(K1 - 1).Cells(I + 5).Value = ESPF(KK, I)
+                            DGVBAL.Rows(K2 - 1).Cells(I + 5).Value = ESPP(KK, I)
+                        Next I
+
+                    End If
+
+                    KK = KK + 1
+
+                Loop Until (KK > 30)
+
+                '******************************************************************************************
+
+                DGVCONR.Rows.Clear()
+                ' In DBAL.HID the contour blocks and the section line have no leading line to skip,
+                ' unlike DADOS.HID.
                 LINHA1 = LineInput(2)
-                ' This file is read by fixed columns rather than split on spaces: id in columns
-                ' 1-2, NB in 4-8, thickness in 9-16, NPLD in 1-2 and IGB in 4-5 of the next line.
-                IB = Mid(LINHA1, 1, 2)
-                NB = Mid(LINHA1, 4, 5)
-                XESPB(KK) = Trim(Mid(LINHA1, 9, 8))
-
                 LINHA2 = LineInput(2)
-                NPLD = Mid(LINHA2, 1, 2)
-                IGB = Mid(LINHA2, 4, 2)
-
                 LINHA3 = LineInput(2)
+                STRX1 = LINHA1.Split(New Char() {" "c}, StringSplitOptions.RemoveEmptyEntries)
+                STRX2 = LINHA2.Split(New Char() {" "c}, StringSplitOptions.RemoveEmptyEntries)
+                STRX3 = LINHA3.Split(New Char() {" "c}, StringSplitOptions.RemoveEmptyEntries)
 
-                If KK <= CInt(XNB) Then
+                NPCR = STRX1(0)
+                IGCR = STRX1(1)
 
-                    ' These are the 1-based grid rows for section KK, for example KK = 3 gives
-                    ' rows 5 and 6 (indices 4 and 5). They match only because rows are added two
-                    ' per section in order, starting from a cleared grid.
-                    K1 = KK * 2 - 1
-                    K2 = KK * 2 - 0
+                DGVCONR.Rows.Add()
+                DGVCONR.Rows(0).Cells(0).Value = NPCR
+                DGVCONR.Rows(0).Cells(1).Value = IGCR
+                DGVCONR.Rows(0).Cells(2).Value = "Z"
 
-                    DGVBAL.Rows.Add()
-                    DGVBAL.Rows(K1 - 1).Cells(0).Value = IB
-                    DGVBAL.Rows(K1 - 1).Cells(1).Value = NB
-                    DGVBAL.Rows(K1 - 1).Cells(2).Value = XESPB(KK)
-                    DGVBAL.Rows(K1 - 1).Cells(3).Value = IGB
-                    DGVBAL.Rows(K1 - 1).Cells(4).Value = NPLD
-                    DGVBAL.Rows(K1 - 1).Cells(5).Value = "Z"
+                DGVCONR.Rows.Add()
+                DGVCONR.Rows(1).Cells(2).Value = "X"
 
-                    DGVBAL.Rows.Add()
-                    DGVBAL.Rows(K2 - 1).Cells(0).Value = IB
-                    DGVBAL.Rows(K2 - 1).Cells(5).Value = "Y"
+                DGVCONR.Rows.Add()
+                DGVCONR.Rows(2).Cells(2).Value = "Y"
 
-                    For I As Integer = 1 To CInt(NPLD)
-                        ' Each value is an 8-column field starting at column 8*I+1, so the first
-                        ' value is columns 9-16 and the second is 17-24. The first 8 columns hold
-                        ' NPLD and IGB on this line, and the plane line skips the same 8 columns.
-                        ESPF(KK, I) = Trim(Mid(LINHA2, (I + 1) * 8 - 7, 8)) 'ESPESSURA BORDO
-                        ESPP(KK, I) = Trim(Mid(LINHA3, (I + 1) * 8 - 7, 8)) 'ESPESSURA PLANO
-                        DGVBAL.Rows(K1 - 1).Cells(I + 5).Value = ESPF(KK, I)
-                        DGVBAL.Rows(K2 - 1).Cells(I + 5).Value = ESPP(KK, I)
-                    Next I
+                For K As Integer = 1 To CInt(NPCR)
+                    XCRZ(K) = STRX1(K + 1)
+                    DGVCONR.Rows(0).Cells(K + 2).Value = XCRZ(K)
+                    XCRX(K) = STRX2(K - 1)
+                    DGVCONR.Rows(1).Cells(K + 2).Value = XCRX(K)
+                    XCRY(K) = STRX3(K - 1)
+                    DGVCONR.Rows(2).Cells(K + 2).Value = XCRY(K)
+                Next
 
-                End If
+                '*****************************************************************************************
 
-                KK = KK + 1
+                DGVCONV.Rows.Clear()
+                LINHA1 = LineInput(2)
+                LINHA2 = LineInput(2)
+                LINHA3 = LineInput(2)
+                STRX1 = LINHA1.Split(New Char() {" "c}, StringSplitOptions.RemoveEmptyEntries)
+                STRX2 = LINHA2.Split(New Char() {" "c}, StringSplitOptions.RemoveEmptyEntries)
+                STRX3 = LINHA3.Split(New Char() {" "c}, StringSplitOptions.RemoveEmptyEntries)
 
-            Loop Until (KK > 30)
+                NPCV = STRX1(0)
+                IGCV = STRX1(1)
 
-            '******************************************************************************************
+                DGVCONV.Rows.Add()
+                DGVCONV.Rows(0).Cells(0).Value = NPCV
+                DGVCONV.Rows(0).Cells(1).Value = IGCV
+                DGVCONV.Rows(0).Cells(2).Value = "Z"
 
-            DGVCONR.Rows.Clear()
-            ' In DBAL.HID the contour blocks and the section line have no leading line to skip,
-            ' unlike DADOS.HID.
-            LINHA1 = LineInput(2)
-            LINHA2 = LineInput(2)
-            LINHA3 = LineInput(2)
-            STRX1 = LINHA1.Split(New Char() {" "c}, StringSplitOptions.RemoveEmptyEntries)
-            STRX2 = LINHA2.Split(New Char() {" "c}, StringSplitOptions.RemoveEmptyEntries)
-            STRX3 = LINHA3.Split(New Char() {" "c}, StringSplitOptions.RemoveEmptyEntries)
+                DGVCONV.Rows.Add()
+                DGVCONV.Rows(1).Cells(2).Value = "X"
 
-            NPCR = STRX1(0)
-            IGCR = STRX1(1)
+                DGVCONV.Rows.Add()
+                DGVCONV.Rows(2).Cells(2).Value = "Y"
 
-            DGVCONR.Rows.Add()
-            DGVCONR.Rows(0).Cells(0).Value = NPCR
-            DGVCONR.Rows(0).Cells(1).Value = IGCR
-            DGVCONR.Rows(0).Cells(2).Value = "Z"
+                For K As Integer = 1 To CInt(NPCV)
+                    XCVZ(K) = STRX1(K + 1)
+                    DGVCONV.Rows(0).Cells(K + 2).Value = XCVZ(K)
+                    XCVX(K) = STRX2(K - 1)
+                    DGVCONV.Rows(1).Cells(K + 2).Value = XCVX(K)
+                    XCVY(K) = STRX3(K - 1)
+                    DGVCONV.Rows(2).Cells(K + 2).Value = XCVY(K)
+                Next
 
-            DGVCONR.Rows.Add()
-            DGVCONR.Rows(1).Cells(2).Value = "X"
+                '*****************************************************************************************
 
-            DGVCONR.Rows.Add()
-            DGVCONR.Rows(2).Cells(2).Value = "Y"
+                DGVCONS.Rows.Clear()
+                LINHA = LineInput(2)
+                STRX = LINHA.Split(New Char() {" "c}, StringSplitOptions.RemoveEmptyEntries)
 
-            For K As Integer = 1 To CInt(NPCR)
-                XCRZ(K) = STRX1(K + 1)
-                DGVCONR.Rows(0).Cells(K + 2).Value = XCRZ(K)
-                XCRX(K) = STRX2(K - 1)
-                DGVCONR.Rows(1).Cells(K + 2).Value = XCRX(K)
-                XCRY(K) = STRX3(K - 1)
-                DGVCONR.Rows(2).Cells(K + 2).Value = XCRY(K)
-            Next
+                DGVCONS.Rows.Add()
+                For K As Integer = 1 To XNB
+                    XCSZ(K) = STRX(K - 1)
+                    DGVCONS.Rows(0).Cells(K - 1).Value = XCSZ(K)
+                Next
+                '******************************************************************************************
 
-            '*****************************************************************************************
-
-            DGVCONV.Rows.Clear()
-            LINHA1 = LineInput(2)
-            LINHA2 = LineInput(2)
-            LINHA3 = LineInput(2)
-            STRX1 = LINHA1.Split(New Char() {" "c}, StringSplitOptions.RemoveEmptyEntries)
-            STRX2 = LINHA2.Split(New Char() {" "c}, StringSplitOptions.RemoveEmptyEntries)
-            STRX3 = LINHA3.Split(New Char() {" "c}, StringSplitOptions.RemoveEmptyEntries)
-
-            NPCV = STRX1(0)
-            IGCV = STRX1(1)
-
-            DGVCONV.Rows.Add()
-            DGVCONV.Rows(0).Cells(0).Value = NPCV
-            DGVCONV.Rows(0).Cells(1).Value = IGCV
-            DGVCONV.Rows(0).Cells(2).Value = "Z"
-
-            DGVCONV.Rows.Add()
-            DGVCONV.Rows(1).Cells(2).Value = "X"
-
-            DGVCONV.Rows.Add()
-            DGVCONV.Rows(2).Cells(2).Value = "Y"
-
-            For K As Integer = 1 To CInt(NPCV)
-                XCVZ(K) = STRX1(K + 1)
-                DGVCONV.Rows(0).Cells(K + 2).Value = XCVZ(K)
-                XCVX(K) = STRX2(K - 1)
-                DGVCONV.Rows(1).Cells(K + 2).Value = XCVX(K)
-                XCVY(K) = STRX3(K - 1)
-                DGVCONV.Rows(2).Cells(K + 2).Value = XCVY(K)
-            Next
-
-            '*****************************************************************************************
-
-            DGVCONS.Rows.Clear()
-            LINHA = LineInput(2)
-            STRX = LINHA.Split(New Char() {" "c}, StringSplitOptions.RemoveEmptyEntries)
-
-            DGVCONS.Rows.Add()
-            For K As Integer = 1 To XNB
-                XCSZ(K) = STRX(K - 1)
-                DGVCONS.Rows(0).Cells(K - 1).Value = XCSZ(K)
-            Next
-            '******************************************************************************************
-
-            FileClose(2)
+            Finally
+                FileClose(2)
+            End Try
             MsgBox("ARQUIVO IMPORTADO COM SUCESSO!")
 
         Else

@@ -224,6 +224,9 @@ Public Class ESTTests
         RODAR(Sub()
                   Dim F As FRMEST = ABRIR()
                   F.CMDIMPCRZ.PerformClick()
+                  ' A file that ends before its KN lines: no success message, and the file is let go.
+                  IO.File.WriteAllLines(PASTA & "/DCRZ.EST", {" 3  2", "      10      20      30"})
+                  Assert.ThrowsAny(Of Exception)(Sub() F.CMDIMPCRZ.PerformClick())
                   IO.File.WriteAllLines(PASTA & "/DCRZ.EST", {" 3  2", "      10      20      30", "   150.0   350.0",
                       "    0.55    1.05    1.40", "    0.45    0.95    1.30", "      26      31", "      81      86"})
                   F.CMDIMPCRZ.PerformClick()
