@@ -440,7 +440,7 @@ Partial Public Class FRMCRZ
                     LINHA2 = LineInput(2)
                     STRX2 = LINHA2.Split(New Char() {" "c}, StringSplitOptions.RemoveEmptyEntries)
                     DGVBAL.Rows.Add()
-                    ' The Z row gets the section number M in column 0.
+                    ' The Z row and the Y row get the section number M in column 0.
                     DGVBAL.Rows(KK).Cells(0).Value = M
                     DGVBAL.Rows(KK).Cells(2).Value = IGB
                     DGVBAL.Rows(KK).Cells(3).Value = NPLD
@@ -451,7 +451,7 @@ Partial Public Class FRMCRZ
                     Next
                     KK = KK + 1
                     DGVBAL.Rows.Add()
-                    DGVBAL.Rows(KK).Cells(0).Value = IB
+                    DGVBAL.Rows(KK).Cells(0).Value = M
                     DGVBAL.Rows(KK).Cells(2).Value = IGB
                     DGVBAL.Rows(KK).Cells(3).Value = NPLD
                     DGVBAL.Rows(KK).Cells(4).Value = "Y"
