@@ -1,6 +1,64 @@
 Partial Class FRMEST
     Inherits System.Windows.Forms.Form
 
+    Friend WithEvents OpenFileDialog1 As System.Windows.Forms.OpenFileDialog
+    Friend WithEvents TAB1 As System.Windows.Forms.TabPage
+    Friend WithEvents TAB6 As System.Windows.Forms.TabPage
+    Friend WithEvents LB1 As System.Windows.Forms.Label
+    Friend WithEvents BT2 As System.Windows.Forms.Button
+    Friend WithEvents BT1 As System.Windows.Forms.Button
+    Friend WithEvents TBTITULO2 As System.Windows.Forms.TextBox
+    Friend WithEvents TBTITULO1 As System.Windows.Forms.TextBox
+    Friend WithEvents DGVEST As System.Windows.Forms.DataGridView
+    Friend WithEvents TAB As System.Windows.Forms.TabControl
+    Friend WithEvents Label13 As System.Windows.Forms.Label
+    Friend WithEvents TXTPESO As System.Windows.Forms.TextBox
+    Friend WithEvents Label15 As System.Windows.Forms.Label
+    Friend WithEvents TXTVCG As System.Windows.Forms.TextBox
+    Friend WithEvents Label14 As System.Windows.Forms.Label
+    Friend WithEvents TXTLCG As System.Windows.Forms.TextBox
+    Friend WithEvents TXTCCC As System.Windows.Forms.TextBox
+    Friend WithEvents Label17 As System.Windows.Forms.Label
+    Friend WithEvents TXTCALADO As System.Windows.Forms.TextBox
+    Friend WithEvents Label16 As System.Windows.Forms.Label
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents TXTPONTAL As System.Windows.Forms.TextBox
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents TXTBOCA As System.Windows.Forms.TextBox
+    Friend WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents TXTLPP As System.Windows.Forms.TextBox
+    Friend WithEvents Label25 As System.Windows.Forms.Label
+    Friend WithEvents TXTDESL As System.Windows.Forms.TextBox
+    Friend WithEvents BTCALCULAR As System.Windows.Forms.Button
+    Friend WithEvents BTSAIR As System.Windows.Forms.Button
+    Friend WithEvents TAB3 As System.Windows.Forms.TabPage
+    Friend WithEvents TAB4 As System.Windows.Forms.TabPage
+    Friend WithEvents DGVHID As System.Windows.Forms.DataGridView
+    Friend WithEvents DGVCRZ As System.Windows.Forms.DataGridView
+    Friend WithEvents CBCRIT As System.Windows.Forms.ComboBox
+    Friend WithEvents Label26 As System.Windows.Forms.Label
+    Friend WithEvents BTSALVAR As System.Windows.Forms.Button
+    Friend WithEvents Label28 As System.Windows.Forms.Label
+    Friend WithEvents TXTPALAGZ As System.Windows.Forms.TextBox
+    Friend WithEvents Label29 As System.Windows.Forms.Label
+    Friend WithEvents TXTPALAGY As System.Windows.Forms.TextBox
+    Friend WithEvents Label30 As System.Windows.Forms.Label
+    Friend WithEvents TXTPALAGX As System.Windows.Forms.TextBox
+    Friend WithEvents Label27 As System.Windows.Forms.Label
+    Friend WithEvents TXTVSER As System.Windows.Forms.TextBox
+    Friend WithEvents DataGridViewTextBoxColumn1 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn2 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn3 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn4 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn5 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn6 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents BTINC As System.Windows.Forms.Button
+    Friend WithEvents BTEXC As System.Windows.Forms.Button
+    Friend WithEvents BTCOP As System.Windows.Forms.Button
+
+    Friend WithEvents LBLBGATO As System.Windows.Forms.Label
+    Friend WithEvents TXTBGATO As System.Windows.Forms.TextBox
+    Friend WithEvents LBLBPULL As System.Windows.Forms.Label
     Friend WithEvents TXTBPULL As System.Windows.Forms.TextBox
     Friend WithEvents LBLBPASS As System.Windows.Forms.Label
     Friend WithEvents TXTBPASS As System.Windows.Forms.TextBox
