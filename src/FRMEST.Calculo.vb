@@ -1,5 +1,4 @@
 #Region "Imports"
-Imports System.IO.Directory
 Imports System.Diagnostics.Process
 #End Region
 Partial Public Class FRMEST

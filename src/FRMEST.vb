@@ -1,4 +1,3 @@
-Imports Newtonsoft.Json
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Public Class FRMEST
     Inherits System.Windows.Forms.Form

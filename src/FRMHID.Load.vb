@@ -1,6 +1,3 @@
-Imports System.Drawing.Printing
-Imports Newtonsoft.Json
-Imports System.Net.Mail
 Partial Public Class FRMHID
     Inherits System.Windows.Forms.Form
 
