@@ -7,10 +7,10 @@ Partial Public Class FRMEST
     ''' grids as they are.
     ''' </summary>
     Private Sub CMDIMPDHID_Click(sender As System.Object, e As System.EventArgs) Handles CMDIMPDHID.Click
-        Dim ANTERIOR As String = VSXPROJ & "\DHID.EST"
+        Dim ARQDHID As String = VSXPROJ & "\DHID.EST"
         TAB.SelectedTab = TAB3
-        If System.IO.File.Exists(ANTERIOR) = True Then
-            FileOpen(2, ANTERIOR, OpenMode.Input)
+        If System.IO.File.Exists(ARQDHID) = True Then
+            FileOpen(2, ARQDHID, OpenMode.Input)
             Try
                 LINHA1 = LineInput(2)
                 ' Columns 1 to 6 hold one-digit flags, columns 7 and 8 hold NLIN, and the title starts
@@ -88,10 +88,10 @@ Partial Public Class FRMEST
     ''' line and one TETAF line.
     ''' </summary>
     Private Sub CMDIMPCRZ_Click(sender As System.Object, e As System.EventArgs) Handles CMDIMPCRZ.Click
-        Dim ANTERIOR As String = VSXPROJ & "\DCRZ.EST"
+        Dim ARQDCRZ As String = VSXPROJ & "\DCRZ.EST"
 
-        If System.IO.File.Exists(ANTERIOR) = True Then
-            FileOpen(3, ANTERIOR, OpenMode.Input)
+        If System.IO.File.Exists(ARQDCRZ) = True Then
+            FileOpen(3, ARQDCRZ, OpenMode.Input)
             Try
                 LINHA = LineInput(3)
                 NAKN = CInt(Val(Mid(LINHA, 1, 2)))
@@ -241,11 +241,11 @@ Partial Public Class FRMEST
     ''' empty, columns A-F as DGVHID and G-H the waterline length and beam for DGVLDA.
     ''' </summary>
     Private Sub CMDIMPDHIDXLS_Click(sender As System.Object, e As System.EventArgs) Handles CMDIMPDHIDXLS.Click
-        Dim ANTERIOR As String = VSXPROJ & "\DHID.XLS"
+        Dim ARQDHID As String = VSXPROJ & "\DHID.XLS"
         TAB.SelectedTab = TAB3
-        If System.IO.File.Exists(ANTERIOR) = True Then
+        If System.IO.File.Exists(ARQDHID) = True Then
             Dim EXCEL As Object = CreateObject("Excel.Application")
-            Dim PLANILHA As Object = EXCEL.Workbooks.Open(ANTERIOR).Worksheets(1)
+            Dim PLANILHA As Object = EXCEL.Workbooks.Open(ARQDHID).Worksheets(1)
             DGVHID.Rows.Clear()
             DGVLDA.Rows.Clear()
             NPHID = 0
@@ -274,11 +274,11 @@ Partial Public Class FRMEST
     ''' in N and Teta F in O.
     ''' </summary>
     Private Sub CMDIMPDCRZXLS_Click(sender As System.Object, e As System.EventArgs) Handles CMDIMPDCRZXLS.Click
-        Dim ANTERIOR As String = VSXPROJ & "\DCRZ.XLS"
+        Dim ARQDCRZ As String = VSXPROJ & "\DCRZ.XLS"
         TAB.SelectedTab = TAB4
-        If System.IO.File.Exists(ANTERIOR) = True Then
+        If System.IO.File.Exists(ARQDCRZ) = True Then
             Dim EXCEL As Object = CreateObject("Excel.Application")
-            Dim PLANILHA As Object = EXCEL.Workbooks.Open(ANTERIOR).Worksheets(1)
+            Dim PLANILHA As Object = EXCEL.Workbooks.Open(ARQDCRZ).Worksheets(1)
             NAKN = 0
             Do While NAKN < 12 AndAlso CELULA(PLANILHA, 1, NAKN + 2) <> ""
                 NAKN = NAKN + 1

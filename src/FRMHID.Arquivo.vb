@@ -11,7 +11,7 @@ Partial Public Class FRMHID
     ''' </summary>
     Private Sub SUBABRIRDADOS()
 
-        Dim TTT As Boolean = False
+        Dim TESTE As Boolean = False
 
         ARQHID = VSXPROJ & "\DADOS.HID"
         Me.Text = ARQHID
@@ -24,9 +24,9 @@ Partial Public Class FRMHID
 
                 '*****************************************************************************************
                 LINHA1 = LineInput(1)
-                ' TTT is False here, so these echoes of each raw line are not shown. Setting it True
+                ' TESTE is False here, so these echoes of each raw line are not shown. Setting it True
                 ' shows each line as it is read.
-                If TTT = True Then MsgBox(LINHA1, vbOKOnly)
+                If TESTE = True Then MsgBox(LINHA1, vbOKOnly)
 
                 ' The header line is fixed-column: ten one-character flags in columns 1-10, then up to
                 ' 70 characters of description. A short line yields empty strings for the missing
@@ -57,7 +57,7 @@ Partial Public Class FRMHID
                 TXTDESCR.Text = DESCR
                 '*****************************************************************************************
                 LINHA2 = LineInput(1)
-                If TTT = True Then MsgBox(LINHA2, vbOKOnly)
+                If TESTE = True Then MsgBox(LINHA2, vbOKOnly)
                 ' RemoveEmptyEntries collapses runs of spaces, so fields are taken by position. A line
                 ' with fewer tokens than read throws on the index.
                 STRX = LINHA2.Split(New Char() {" "c}, StringSplitOptions.RemoveEmptyEntries)
@@ -80,7 +80,7 @@ Partial Public Class FRMHID
                 '*****************************************************************************************
 
                 LINHA3 = LineInput(1)
-                If TTT = True Then MsgBox(LINHA3, vbOKOnly)
+                If TESTE = True Then MsgBox(LINHA3, vbOKOnly)
                 STRX = LINHA3.Split(New Char() {" "c}, StringSplitOptions.RemoveEmptyEntries)
                 XLOA = STRX(0)
                 XDENS = STRX(1)
@@ -101,7 +101,7 @@ Partial Public Class FRMHID
                 '*****************************************************************************************
 
                 LINHA = LineInput(1)
-                If TTT = True Then MsgBox(LINHA, vbOKOnly)
+                If TESTE = True Then MsgBox(LINHA, vbOKOnly)
                 STRX = LINHA.Split(New Char() {" "c}, StringSplitOptions.RemoveEmptyEntries)
                 XNB = STRX(0)
                 XNEB = STRX(1)
