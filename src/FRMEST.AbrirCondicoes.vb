@@ -90,7 +90,7 @@ Partial Public Class FRMEST
                 End If
 
                 LINHA = LineInput(1)
-                For K = 1 To Val(NDKN)
+                For K = 1 To NDKN
                     DESLKN(K) = Trim(Mid(LINHA, K * 8 - 7, 8))
                 Next
                 For K = 1 To NDKN

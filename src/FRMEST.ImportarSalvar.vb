@@ -104,8 +104,8 @@ Partial Public Class FRMEST
                     DGVCRZ.Columns(K).HeaderCell.Value = IIf(K <= NAKN, Trim(ANGKN(K)), "")
                 Next
                 LINHA = LineInput(3)
-                For K = 1 To Val(NDKN)
-                    DESLKN(CInt(K)) = Trim(Mid(LINHA, CInt((K * 8) - 7), 8))
+                For K = 1 To NDKN
+                    DESLKN(K) = Trim(Mid(LINHA, (K * 8) - 7, 8))
                 Next
                 DGVCRZ.Rows.Clear()
                 ' Grid row K-1 holds displacement K in cell 0 and its KN values in cells 1 to NAKN.
