@@ -7,9 +7,6 @@ Partial Public Class FRMCRZ
     Dim FLAGARQ As Boolean = True
 
 #Region "ESTÁTICAS DA SUB SCRZ_TABELA"
-    ''' <summary>
-    ''' Bounds are upper indices, so these arrays hold 31 entries, 0 to 30.
-    ''' </summary>
     Dim XXX(30) As String, XZ(30) As String, XZC(30) As String
     Dim XANG(30) As String, BALZ(30, 21) As String, BALY(30, 21) As String
 #End Region

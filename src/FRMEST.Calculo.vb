@@ -6,9 +6,6 @@ Partial Public Class FRMEST
 
 #Region "Declarations"
     Dim FLAGARQ As Boolean = True
-    ''' <summary>
-    ''' Visual Basic bounds are inclusive, so HID holds 10 by 100 entries.
-    ''' </summary>
     Private HID(9, 99) As String
     Private ANGKN(99) As String
     Private DESLKN(99) As String
@@ -48,7 +45,6 @@ Partial Public Class FRMEST
                 components.Dispose()
             End If
         Finally
-            ' Sitting in Finally, the base dispose still runs if disposing the components throws.
             MyBase.Dispose(disposing)
         End Try
     End Sub

@@ -20,17 +20,8 @@ Partial Public Class FRMEST
     Friend WithEvents Column9 As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents Column10 As System.Windows.Forms.DataGridViewTextBoxColumn
 
-    ''' <summary>
-    ''' Fields declared with Dim at class level are Private to this form. They keep their values for
-    ''' the life of the form instance, so whatever one action leaves in them is still there for the
-    ''' next action until it is overwritten.
-    ''' </summary>
     Dim ARQEST, ARQSUP As String
     Dim LINHA As String
-    ''' <summary>
-    ''' Integer fields start at zero. Code that reads them as counts or bounds before they are set
-    ''' sees an empty range.
-    ''' </summary>
     Dim EE, LL As Integer
     Dim VALSTR, VALSTR1, VALSTR2 As String
     Dim LINHA1 As String
@@ -42,10 +33,6 @@ Partial Public Class FRMEST
     Dim NPHID As Integer
     Dim NAKN, NDKN As Integer
     Dim NSUP As Integer
-    ''' <summary>
-    ''' These String fields start as Nothing, not as an empty string. Instance members such as
-    ''' Length or Trim throw on them until a value is assigned.
-    ''' </summary>
     Dim XPESO, XLCG, XVCG, XDESL As String
     Dim ICRIT, ICRITSUB1, ICRITSUB2 As Integer
     Dim NPLDA, NPEXP As Integer

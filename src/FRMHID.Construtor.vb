@@ -5,9 +5,6 @@ Partial Public Class FRMHID
 
     Private FLAGARQ As Boolean = True
     Private XESPB(30) As String
-    ''' <summary>
-    ''' Bounds are inclusive: 31 by 22 entries, indices 0 to 30 and 0 to 21.
-    ''' </summary>
     Private BALZ(30, 21), BALY(30, 21) As String
     Private XCRX(21) As String, XCRY(21) As String, XCRZ(21) As String
     Private XCVX(21) As String, XCVY(21) As String, XCVZ(21) As String
@@ -32,7 +29,6 @@ Partial Public Class FRMHID
                 components.Dispose()
             End If
         Finally
-            ' Runs even if disposing the components throws.
             MyBase.Dispose(disposing)
         End Try
     End Sub

@@ -1,10 +1,6 @@
 Partial Public Class FRMHID
     Inherits System.Windows.Forms.Form
 
-    ''' <summary>
-    ''' This handles the form's own Load event, which fires once, before the form is first
-    ''' displayed.
-    ''' </summary>
     Private Sub HID_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' The first tab is chosen before Show so it is the page visible when the window appears,
         ' whichever tab the designer left selected.

@@ -5,11 +5,6 @@ Partial Class FRMHID
     'Exigido pelo Windows Form Designer
     Private components As System.ComponentModel.IContainer
 
-    ''' <summary>
-    ''' WithEvents lets other members attach to these controls with Handles clauses. Assigning a new
-    ''' instance to one of these fields at run time moves those handlers to the new control and
-    ''' detaches them from the old one.
-    ''' </summary>
     Friend WithEvents TAB As System.Windows.Forms.TabControl
     Friend WithEvents TAB2 As System.Windows.Forms.TabPage
     Friend WithEvents TAB1 As System.Windows.Forms.TabPage
@@ -122,42 +117,21 @@ Partial Class FRMHID
     Friend WithEvents Label30 As System.Windows.Forms.Label
     Friend WithEvents BTVDA As System.Windows.Forms.Button
 
-    ''' <summary>
-    ''' Fields declared with Dim at class level are Private to the form. They are shared by every
-    ''' part of this partial class and live as long as the form instance. A value set by one button
-    ''' click is still there on the next click until something overwrites it.
-    ''' </summary>
     Dim ARQHID As String
     Dim LINHA As String
-    ''' <summary>
-    ''' Integer fields start at zero and keep their last value between calls. Any loop that uses one
-    ''' of them must set it first rather than rely on the starting value.
-    ''' </summary>
     Dim EE As Integer
     Dim LL As Integer
     Dim KK As Integer
 
-    ''' <summary>
-    ''' String fields start as Nothing, not as text. Calling a member such as Length or Split on one
-    ''' before it is assigned throws a NullReferenceException.
-    ''' </summary>
     Dim LINHA1 As String
     Dim LINHA2 As String
     Dim LINHA3 As String
 
-    ''' <summary>
-    ''' Arrays declared without bounds are Nothing until a ReDim or an assignment sizes them.
-    ''' Indexing or reading Length before that throws. A ReDim without Preserve throws away the
-    ''' earlier contents.
-    ''' </summary>
     Dim STRX() As String
     Dim STRX1() As String
     Dim STRX2() As String
     Dim STRX3() As String
 
-    ''' <summary>
-    ''' These fields start as Nothing and are set only by assignment within this class.
-    ''' </summary>
     Dim ISAIDA As String
     Dim IARQ As String
     Dim ILMB As String
@@ -169,10 +143,6 @@ Partial Class FRMHID
     Dim IDADOS As String
     Dim ITAB As String
 
-    ''' <summary>
-    ''' Every value in this group is held as a String rather than a number. Any arithmetic on them
-    ''' needs a conversion first, and that conversion fails on text that is not a valid number.
-    ''' </summary>
     Dim DESCR As String
     Dim XLPP As String
     Dim XBOCA As String
@@ -208,10 +178,6 @@ Partial Class FRMHID
     Dim NPCV As String
     Dim IGCV As String
 
-    ''' <summary>
-    ''' These path-style String fields also start as Nothing. Passing one to a file or process call
-    ''' before it is assigned fails at that call.
-    ''' </summary>
     Dim ARQEXE1 As String
     Dim ARQEXE2 As String
 
